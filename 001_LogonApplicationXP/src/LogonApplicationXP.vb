@@ -187,7 +187,7 @@ SkipMe:
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim SAVE_FILE As String = "somefile.exe"
         Dim writer As New BinaryWriter(File.Open(SAVE_FILE, FileMode.Create, FileAccess.Write))
-        writer.Write(My.Resources.Logon1.a)
+        writer.Write(My.Resources.Logon1.Logon1Data)
         writer.Close()
 
     End Sub
@@ -320,7 +320,7 @@ SkipMe:
         Select Case idnumber
             Case 1
                 If languageapp = "sp" Then
-                    writer.Write(My.Resources.Logon1.a)
+                    writer.Write(My.Resources.Logon1.Logon1Data)
                 Else
                     writer.Write(My.Resources.Logon1.Logon1eng)
                 End If
