@@ -334,4 +334,25 @@ Partial Public Class main
             Return ("no")
         End If
     End Function
+
+    ''' <summary>
+    ''' The ZIP output: the same package that folderCopy makes, built in a folder under Temp and
+    ''' written into the ZIP file at zipPath, with Themes and logon at its root. Returns
+    ''' folderCopy's "ok" or "no", and "no" when the ZIP file can't be written.
+    ''' </summary>
+    Private Function makeZip(ByVal zipPath As String)
+        Dim zipFolder As String = System.Environment.GetEnvironmentVariable("Temp") & "\" & themeboxname.Text & " zip"
+        Dim result As String = folderCopy(zipFolder)
+
+        Try
+            Using zip As New Ionic.Zip.ZipFile()
+                zip.AddDirectory(zipFolder)
+                zip.Save(zipPath)
+            End Using
+        Catch ex As Exception
+            MsgBox("Error al crear el archivo ZIP, revise la ruta de destino", MsgBoxStyle.Critical, "Error en ZIP")
+            result = "no"
+        End Try
+        Return result
+    End Function
 End Class

@@ -1,0 +1,3 @@
+Public Class KeyForm
+
+End Class

@@ -1,0 +1,3 @@
+Public Class LogonExampleWindow
+
+End Class
