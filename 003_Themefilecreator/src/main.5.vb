@@ -635,7 +635,7 @@ Partial Public Class main
         Dim encoders As ImageCodecInfo()
         encoders = ImageCodecInfo.GetImageEncoders
 
-        For j = 0 To encoders.Length
+        For j = 0 To encoders.Length - 1
             If encoders(j).MimeType = mimeType Then
                 Return encoders(j)
             End If
