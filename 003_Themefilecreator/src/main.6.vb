@@ -230,6 +230,37 @@ Partial Public Class main
     End Sub
 
     ''' <summary>
+    ''' KeyForm hands the typed key here. Only a key that validateKey accepts is kept under HKCU and
+    ''' registers the copy.
+    ''' </summary>
+    Public Sub registerKey(ByVal InputKey As String)
+        If validateKey(InputKey) Then
+            Registry.SetValue("HKEY_CURRENT_USER\Software\Themefilecreator", "Key", InputKey)
+            DTCKey = InputKey
+            keyFound = True
+            btnRegister.Visible = False
+        End If
+    End Sub
+
+    Private Sub main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        myToolTip = New ToolTip()
+        ' Inno Setup 5 (the version ISSI works with) keeps its folder in its uninstall entry.
+        Dim innoFolder As String = Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Uninstall\Inno Setup 5_is1", "InstallLocation", "")
+        If innoFolder <> "" And File.Exists(innoFolder & "Compil32.exe") Then
+            innoPath = innoFolder & "Compil32.exe"
+            issiPanelInfo.Visible = True
+            IssiOptionShow()
+            If Not Directory.Exists(issiPath.SelectedPath) Then issiLblPathError.Visible = True
+        Else
+            GroupBox8.Visible = True
+        End If
+        ' validateKey shows a message when it refuses, so it is only asked about a kept key.
+        DTCKey = Registry.GetValue("HKEY_CURRENT_USER\Software\Themefilecreator", "Key", "")
+        If DTCKey <> "" Then keyFound = validateKey(DTCKey)
+        btnRegister.Visible = Not keyFound
+    End Sub
+
+    ''' <summary>
     ''' Returns the script text as a String, or the Boolean False when no ISSI folder is set.
     ''' Callers have to check which type came back before they use the result as text.
     ''' </summary>
