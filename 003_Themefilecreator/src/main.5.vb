@@ -44,6 +44,57 @@ Partial Public Class main
         End If
     End Sub
 
+    Private Sub savebuttonZIP_Click(sender As System.Object, e As System.EventArgs) Handles savebuttonZIP.Click
+        SaveFileZIP.Filter = "Archivo ZIP|*.zip"
+        SaveFileZIP.Title = "Guardar Archivo ZIP"
+        If SaveFileZIP.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            zipRadio.Checked = True
+            saveboxzip.Text = SaveFileZIP.FileName
+        End If
+    End Sub
+
+    Private Sub saveButtonFolder_Click(sender As System.Object, e As System.EventArgs) Handles saveButtonFolder.Click
+        If saveFolder.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            folderRadio.Checked = True
+            saveboxfolder.Text = saveFolder.SelectedPath
+        End If
+    End Sub
+
+    Private Sub outputX1_Click(sender As System.Object, e As System.EventArgs) Handles outputX1.Click
+        saveboxzip.Text = ""
+        SaveFileZIP.FileName = ""
+    End Sub
+
+    Private Sub outputX2_Click(sender As System.Object, e As System.EventArgs) Handles outputX2.Click
+        saveboxfolder.Text = ""
+        saveFolder.SelectedPath = ""
+    End Sub
+
+    Private Sub outputX3_Click(sender As System.Object, e As System.EventArgs) Handles outputX3.Click
+        innoSetupBox.Text = ""
+        innoSetupFile.SelectedPath = ""
+    End Sub
+
+    Private Sub outputX4_Click(sender As System.Object, e As System.EventArgs) Handles outputX4.Click
+        innoLicenceBox.Text = ""
+        innoLicence.FileName = ""
+    End Sub
+
+    Private Sub outputX5_Click(sender As System.Object, e As System.EventArgs) Handles outputX5.Click
+        innoImageBox.Text = ""
+        innoImage.FileName = ""
+    End Sub
+
+    Private Sub outputX6_Click(sender As System.Object, e As System.EventArgs) Handles outputX6.Click
+        innoImage2Box.Text = ""
+        innoImage2.FileName = ""
+    End Sub
+
+    Private Sub outputX7_Click(sender As System.Object, e As System.EventArgs) Handles outputX7.Click
+        innoIcoBox.Text = ""
+        innoIco.FileName = ""
+    End Sub
+
     Private Sub themeboxname_KeyPress(ByVal sender As Object, _
                            ByVal e As KeyPressEventArgs) Handles themeboxname.KeyPress
         ' Only ASCII letters and digits, backspace and space pass. Accented letters and
@@ -227,7 +278,7 @@ Partial Public Class main
     ''' The two labels swap meaning with the checkbox: the bar reads as transparency when it is
     ''' checked and as colour intensity when it is not.
     ''' </summary>
-    Private Sub transEnable_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub transEnable_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles transEnable.CheckedChanged
         If transEnable.Checked Then
             lblTransMore.Text = "Más Transparente"
             lblTransLess.Text = "Menos Transparente"
@@ -263,97 +314,97 @@ Partial Public Class main
     ''' its mark. TransBar.Value throws ArgumentOutOfRangeException if a preset is outside the bar's
     ''' Minimum–Maximum.
     ''' </summary>
-    Private Sub ColorBox0_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ColorBox0_Click(sender As System.Object, e As System.EventArgs) Handles ColorBox0.Click
         colorTheme = "75BAFA"
         TransBar.Value = 16
         clearColors()
         ColorBox0.BackColor = Color.CornflowerBlue
     End Sub
-    Private Sub ColorBox1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ColorBox1_Click(sender As System.Object, e As System.EventArgs) Handles ColorBox1.Click
         colorTheme = "0046AD"
         TransBar.Value = 28
         clearColors()
         ColorBox1.BackColor = Color.CornflowerBlue
     End Sub
-    Private Sub ColorBox2_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ColorBox2_Click(sender As System.Object, e As System.EventArgs) Handles ColorBox2.Click
         colorTheme = "32CDCD"
         TransBar.Value = 21
         clearColors()
         ColorBox2.BackColor = Color.CornflowerBlue
     End Sub
-    Private Sub ColorBox3_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ColorBox3_Click(sender As System.Object, e As System.EventArgs) Handles ColorBox3.Click
         colorTheme = "14A600"
         TransBar.Value = 16
         clearColors()
         ColorBox3.BackColor = Color.CornflowerBlue
     End Sub
-    Private Sub ColorBox4_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ColorBox4_Click(sender As System.Object, e As System.EventArgs) Handles ColorBox4.Click
         colorTheme = "97D937"
         TransBar.Value = 16
         clearColors()
         ColorBox4.BackColor = Color.CornflowerBlue
     End Sub
-    Private Sub ColorBox5_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ColorBox5_Click(sender As System.Object, e As System.EventArgs) Handles ColorBox5.Click
         colorTheme = "FADC0E"
         TransBar.Value = 12
         clearColors()
         ColorBox5.BackColor = Color.CornflowerBlue
     End Sub
-    Private Sub ColorBox6_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ColorBox6_Click(sender As System.Object, e As System.EventArgs) Handles ColorBox6.Click
         colorTheme = "FF9C00"
         TransBar.Value = 21
         clearColors()
         ColorBox6.BackColor = Color.CornflowerBlue
     End Sub
-    Private Sub ColorBox7_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ColorBox7_Click(sender As System.Object, e As System.EventArgs) Handles ColorBox7.Click
         colorTheme = "CE0F0F"
         TransBar.Value = 29
         clearColors()
         ColorBox7.BackColor = Color.CornflowerBlue
     End Sub
-    Private Sub ColorBox8_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ColorBox8_Click(sender As System.Object, e As System.EventArgs) Handles ColorBox8.Click
         colorTheme = "FF0099"
         TransBar.Value = 16
         clearColors()
         ColorBox8.BackColor = Color.CornflowerBlue
     End Sub
-    Private Sub ColorBox9_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ColorBox9_Click(sender As System.Object, e As System.EventArgs) Handles ColorBox9.Click
         colorTheme = "FCC7F8"
         TransBar.Value = 17
         clearColors()
         ColorBox9.BackColor = Color.CornflowerBlue
     End Sub
-    Private Sub ColorBox10_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ColorBox10_Click(sender As System.Object, e As System.EventArgs) Handles ColorBox10.Click
         colorTheme = "6E3BA1"
         TransBar.Value = 22
         clearColors()
         ColorBox10.BackColor = Color.CornflowerBlue
     End Sub
-    Private Sub ColorBox11_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ColorBox11_Click(sender As System.Object, e As System.EventArgs) Handles ColorBox11.Click
         colorTheme = "8D5A94"
         TransBar.Value = 12
         clearColors()
         ColorBox11.BackColor = Color.CornflowerBlue
     End Sub
-    Private Sub ColorBox12_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ColorBox12_Click(sender As System.Object, e As System.EventArgs) Handles ColorBox12.Click
         colorTheme = "98844C"
         TransBar.Value = 16
         clearColors()
         ColorBox12.BackColor = Color.CornflowerBlue
     End Sub
-    Private Sub ColorBox13_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ColorBox13_Click(sender As System.Object, e As System.EventArgs) Handles ColorBox13.Click
         colorTheme = "4F1B1B"
         TransBar.Value = 28
         clearColors()
         ColorBox13.BackColor = Color.CornflowerBlue
     End Sub
-    Private Sub ColorBox14_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ColorBox14_Click(sender As System.Object, e As System.EventArgs) Handles ColorBox14.Click
         colorTheme = "555555"
         TransBar.Value = 21
         clearColors()
         ColorBox14.BackColor = Color.CornflowerBlue
     End Sub
-    Private Sub ColorBox15_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ColorBox15_Click(sender As System.Object, e As System.EventArgs) Handles ColorBox15.Click
         colorTheme = "FCFCFC"
         TransBar.Value = 12
         clearColors()
@@ -373,6 +424,116 @@ Partial Public Class main
     Private Sub extraWallpapersX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles extraWallpapersX.Click
         extraWallpaperBox.Text = ""
         extraWallpaperFolder.SelectedPath = ""
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        msstyle.Filter = "Estilo visual|*.msstyles"
+        msstyle.Title = "Buscar Estilo visual"
+        If msstyle.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            msstylesBox.Text = msstyle.FileName
+            msstylesName = onlyFileName(msstyle.FileName)
+        End If
+    End Sub
+
+    Private Sub stylesX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles stylesX.Click
+        msstylesBox.Text = ""
+        msstyle.FileName = ""
+        msstylesName = ""
+    End Sub
+
+    Private Sub icobutton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles icobutton1.Click
+        ico1.Filter = "Iconos|*.ico"
+        ico1.Title = "Buscar Icono"
+        If ico1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            icoBox1.Text = ico1.FileName
+            icoFileName1 = onlyFileName(ico1.FileName)
+            picturePc.Image = LoadIconFromFile(ico1.FileName).ToBitmap()
+        End If
+    End Sub
+
+    Private Sub TX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TX1.Click
+        icoBox1.Text = ""
+        ico1.FileName = ""
+        icoFileName1 = ""
+    End Sub
+
+    Private Sub icobutton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles icobutton2.Click
+        ico2.Filter = "Iconos|*.ico"
+        ico2.Title = "Buscar Icono"
+        If ico2.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            icoBox2.Text = ico2.FileName
+            icoFileName2 = onlyFileName(ico2.FileName)
+            pictureDocuments.Image = LoadIconFromFile(ico2.FileName).ToBitmap()
+        End If
+    End Sub
+
+    Private Sub TX2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TX2.Click
+        icoBox2.Text = ""
+        ico2.FileName = ""
+        icoFileName2 = ""
+    End Sub
+
+    Private Sub icobutton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles icobutton3.Click
+        ico3.Filter = "Iconos|*.ico"
+        ico3.Title = "Buscar Icono"
+        If ico3.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            icoBox3.Text = ico3.FileName
+            icoFileName3 = onlyFileName(ico3.FileName)
+            PictureNetwork.Image = LoadIconFromFile(ico3.FileName).ToBitmap()
+        End If
+    End Sub
+
+    Private Sub TX3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TX3.Click
+        icoBox3.Text = ""
+        ico3.FileName = ""
+        icoFileName3 = ""
+    End Sub
+
+    Private Sub icobutton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles icobutton4.Click
+        ico4.Filter = "Iconos|*.ico"
+        ico4.Title = "Buscar Icono"
+        If ico4.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            icoBox4.Text = ico4.FileName
+            icoFileName4 = onlyFileName(ico4.FileName)
+            pictureElements.Image = LoadIconFromFile(ico4.FileName).ToBitmap()
+        End If
+    End Sub
+
+    Private Sub TX4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TX4.Click
+        icoBox4.Text = ""
+        ico4.FileName = ""
+        icoFileName4 = ""
+    End Sub
+
+    Private Sub icobutton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles icobutton5.Click
+        ico5.Filter = "Iconos|*.ico"
+        ico5.Title = "Buscar Icono"
+        If ico5.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            icoBox5.Text = ico5.FileName
+            icoFileName5 = onlyFileName(ico5.FileName)
+            pictureEmpty.Image = LoadIconFromFile(ico5.FileName).ToBitmap()
+        End If
+    End Sub
+
+    Private Sub TX5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TX5.Click
+        icoBox5.Text = ""
+        ico5.FileName = ""
+        icoFileName5 = ""
+    End Sub
+
+    Private Sub wall1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles wall1.Click
+        wallpaper1.Filter = "Imágenes|*.jpg;*.jpeg;*.bmp;*.png"
+        wallpaper1.Title = "Buscar Wallpaper"
+        If wallpaper1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            wallbox1.Text = wallpaper1.FileName
+            wallpaperName = onlyFileName(wallpaper1.FileName)
+        End If
+    End Sub
+
+    Private Sub WX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WX1.Click
+        wallbox1.Text = ""
+        wallpaper1.FileName = ""
+        wallpaperName = ""
     End Sub
 
     ''' <summary>
@@ -611,6 +772,14 @@ Partial Public Class main
         System.Diagnostics.Process.Start("http://themes-blog.example/blog/?page_id=1257")
     End Sub
 
+    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
+        System.Diagnostics.Process.Start("http://www.theme-maker.example/")
+    End Sub
+
+    Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
+        System.Diagnostics.Process.Start("http://www.jrsoftware.org")
+    End Sub
+
     Private Sub LinkLabel3_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel3.LinkClicked
         LogonExampleWindow.Show()
     End Sub
@@ -623,6 +792,24 @@ Partial Public Class main
             TabControl1.SelectedTab = TabPage1
         Else
             installPreviewMain.ShowDialog()
+        End If
+    End Sub
+
+    Private Sub themebuttonreload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles themebuttonreload.Click
+        ' Both scripts need the version and the theme name, so nothing is built without them.
+        If comboOS.SelectedIndex = -1 Then
+            MsgBox("Seleccione algún sistema operativo", MsgBoxStyle.Exclamation, "Falta Sistema Operativo")
+            TabControl1.SelectedTab = TabPage1
+        ElseIf themeboxname.Text = "" Then
+            MsgBox("Escriba el nombre del tema", MsgBoxStyle.Exclamation, "Falta Nombre del tema")
+            TabControl1.SelectedTab = TabPage1
+        Else
+            ' And (not AndAlso) so both scripts are rebuilt every time.
+            If dotTheme() = "ok" And innoScript() = "ok" Then
+                createFile.Enabled = True
+            Else
+                createFile.Enabled = False
+            End If
         End If
     End Sub
 
