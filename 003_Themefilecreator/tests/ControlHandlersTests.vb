@@ -14,12 +14,12 @@ Public Class ControlHandlersTests
     End Sub
 
     ' Runs act while a timer closes the first message box it opens; returns that box's title.
-    Private Shared Function ClosingMsgBox(f As main, act As Action) As String
+    Private Shared Function ClosingMsgBox(act As Action) As String
         Dim seen As String = Nothing
         Dim t As New Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
                                For Each o As Form In Application.OpenForms
-                                   If o IsNot f Then
+                                   If o.GetType().Name = "MessageBoxForm" AndAlso Not o.InvokeRequired Then
                                        seen = o.Text
                                        o.Close()
                                        Exit For
@@ -151,17 +151,17 @@ Public Class ControlHandlersTests
     Public Sub CreateScriptsRefusesMissingSystemOrNameOrShell()
         Using f = NewForm(-1, "T")
             f.TabControl1.SelectedTab = f.TabPage2
-            Assert.Equal("Falta Sistema Operativo", ClosingMsgBox(f, Sub() CreateScripts(f)))
+            Assert.Equal("Falta Sistema Operativo", ClosingMsgBox(Sub() CreateScripts(f)))
             Assert.Same(f.TabPage1, f.TabControl1.SelectedTab)
             f.comboOS.SelectedIndex = 1
             f.themeboxname.Text = ""
-            Assert.Equal("Falta Nombre del tema", ClosingMsgBox(f, Sub() CreateScripts(f)))
+            Assert.Equal("Falta Nombre del tema", ClosingMsgBox(Sub() CreateScripts(f)))
             Assert.Equal("", f.themebox1.Text & f.innobox.Text)
             Assert.False(f.createFile.Enabled)
             f.comboOS.SelectedIndex = 0
             f.themeboxname.Text = "T"
             f.msstyle.FileName = Path.Combine(Path.GetTempPath(), "noshell", "x.msstyles") : f.msstylesBox.Text = f.msstyle.FileName
-            ClosingMsgBox(f, Sub() CreateScripts(f))
+            ClosingMsgBox(Sub() CreateScripts(f))
             Assert.Contains("[Setup]", f.innobox.Text)
             Assert.False(f.createFile.Enabled)
         End Using
