@@ -1,15 +1,10 @@
-Imports System.IO
-Imports System.Reflection
-Imports System.Windows.Forms
-Imports Theme_file_creator
-
 ' The handlers of main's controls, raised through the controls' own events (so the Handles
 ' joins are part of what is tested). File dialogs can't be driven here: a pick is set up as
 ' the pick handlers leave it (dialog FileName, box, name field).
 Public Class ControlHandlersTests
 
     Private Shared Sub Raise(c As Object, onEvent As String, Optional args As EventArgs = Nothing)
-        Dim m = c.GetType().GetMethod(onEvent, BindingFlags.NonPublic Or BindingFlags.Instance)
+        Dim m = c.GetType().GetMethod(onEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         m.Invoke(c, New Object() {If(args, EventArgs.Empty)})
     End Sub
 
@@ -36,7 +31,7 @@ Public Class ControlHandlersTests
     ' Clicks the button and, as a user would, answers the file dialog it opens with file (the
     ' dialog's own name box and Open button).
     Private Shared Sub PickWith(button As Control, dlg As FileDialog, file As String)
-        Dim bf = BindingFlags.NonPublic Or BindingFlags.Instance
+        Dim bf = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
         Dim t As New Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
                                t.Stop()
@@ -48,14 +43,14 @@ Public Class ControlHandlersTests
         t.Dispose()
     End Sub
 
-    Private Shared Function NewForm(os As Integer, name As String) As main
-        Dim f As New main()
+    Private Shared Function NewForm(os As Integer, name As String) As Theme_file_creator.main
+        Dim f As New Theme_file_creator.main()
         f.comboOS.SelectedIndex = os
         f.themeboxname.Text = name
         Return f
     End Function
 
-    Private Shared Sub CreateScripts(f As main)
+    Private Shared Sub CreateScripts(f As Theme_file_creator.main)
         Raise(f.themebuttonreload, "OnClick")
     End Sub
 
