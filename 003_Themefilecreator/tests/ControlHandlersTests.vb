@@ -1,11 +1,11 @@
 ' The handlers of main's controls, raised through the controls' own events (so the Handles
-' joins are part of what is tested). File dialogs can't be driven here: a pick is set up as
-' the pick handlers leave it (dialog FileName, box, name field).
+' joins are part of what is tested). File dialogs are answered through Mono's own dialog
+' (PickWith); elsewhere a pick is set up as the pick handlers leave it (dialog, box, name field).
 Public Class ControlHandlersTests
 
-    Private Shared Sub Raise(c As Object, onEvent As String, Optional args As EventArgs = Nothing)
+    Private Shared Sub Raise(c As Object, onEvent As String)
         Dim m = c.GetType().GetMethod(onEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        m.Invoke(c, New Object() {If(args, EventArgs.Empty)})
+        m.Invoke(c, New Object() {EventArgs.Empty})
     End Sub
 
     ' Runs act while a timer closes the first message box it opens; returns that box's title.
@@ -57,7 +57,7 @@ Public Class ControlHandlersTests
     ' Each kind of pick fills the dialog, the box and the name field the scripts read.
     <Fact>
     Public Sub PickingFillsBoxDialogAndName()
-        Dim dir = Path.Combine(Path.GetTempPath(), "dtc4-pick")
+        Dim dir = Path.Combine(Path.GetTempPath(), "themes-pick")
         Directory.CreateDirectory(dir)
         For Each n In {"s.msstyles", "i.ico", "w.jpg", "c.ani", "d.wav", "b.wav"}
             File.WriteAllText(Path.Combine(dir, n), "x")
@@ -114,7 +114,7 @@ Public Class ControlHandlersTests
     <InlineData(3, "%SystemRoot%", "\SystemExit]", "Windows 8 Theme")>
     <InlineData(4, "%SystemRoot%", "\SystemExit]", "Windows 8.1 Theme")>
     Public Sub CreateScriptsNamesPickedFiles(os As Integer, root As String, exitKey As String, app As String)
-        Dim dir = Path.Combine(Path.GetTempPath(), "dtc4-" & os)
+        Dim dir = Path.Combine(Path.GetTempPath(), "themes-" & os)
         Directory.CreateDirectory(Path.Combine(dir, "shell"))
         Using f = NewForm(os, "Blue Sky")
             f.cursor1.FileName = Path.Combine(dir, "arrow.cur") : f.cursorbox1.Text = f.cursor1.FileName : f.cursorFileName1 = "arrow.cur"
