@@ -11,7 +11,7 @@ Namespace myLib
         ''' "VistaFiles\..." directly.
         ''' </summary>
         Public Shared Function App_Path() As String
-            Return AppDomain.CurrentDomain.BaseDirectory
+            Return AppDomain.CurrentDomain.BaseDirectory.TrimEnd("\"c, "/"c) & IO.Path.DirectorySeparatorChar
         End Function
 
         ''' <summary>

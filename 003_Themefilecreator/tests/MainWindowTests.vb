@@ -5,13 +5,6 @@ Public Class MainWindowTests
     Private ReadOnly f As Theme_file_creator.main = Theme_file_creator.My.MyProject.Forms.main
     Private ReadOnly logon As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Logon")
 
-    Shared Sub New()
-        ' Under Mono xunit's test domain has its folder without the closing "/" that the program's
-        ' own start gives it (App_Path() returns that folder): it is given here.
-        Dim setup = GetType(AppDomain).GetProperty("SetupInformationNoCopy", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(AppDomain.CurrentDomain)
-        If Not setup.ApplicationBase.EndsWith("/") Then setup.ApplicationBase &= "/"
-    End Sub
-
     Sub New()
         f.Show()
     End Sub
