@@ -7,7 +7,7 @@ Public Class StartupAndCreateTests
     Private ReadOnly oldTemp As String = Environment.GetEnvironmentVariable("Temp")
     Private ReadOnly msgs As New List(Of String)
     Private ReadOnly f As New Global.Theme_file_creator.main()
-    Private Shared ReadOnly Beside As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c) & "/"
+    Private Shared ReadOnly Beside As String = Global.Theme_file_creator.myLib.HelperClass.App_Path()
 
     Sub New()
         Directory.CreateDirectory(Path.Combine(dir, "temp"))
@@ -42,7 +42,7 @@ Public Class StartupAndCreateTests
         Return p
     End Function
 
-    ''' <summary>A style with its shell and en-us folders beside it, an icon, a cursor and a sound; then Create scripts.</summary>
+    ''' <summary>A style with its shell and en-us folders beside it, an icon, a cursor, a sound and a logon image; then Create scripts.</summary>
     Private Sub Theme(ByVal os As Integer)
         f.comboOS.SelectedIndex = os
         f.msstyle.FileName = Pick("style/aero.msstyles") : f.msstylesBox.Text = f.msstyle.FileName
@@ -50,11 +50,12 @@ Public Class StartupAndCreateTests
         f.ico1.FileName = Pick("pc.ico") : f.icoBox1.Text = f.ico1.FileName
         f.cursor1.FileName = Pick("arrow.cur") : f.cursorbox1.Text = f.cursor1.FileName
         f.sound2.FileName = Pick("ding.wav") : f.soundbox2.Text = f.sound2.FileName
+        f.logonSevenPath = Pick("logon.jpg") : f.txtLogonSeven.Text = f.logonSevenPath
         Invoke(f, "themebuttonreload_Click", f, EventArgs.Empty)
         Assert.True(f.createFile.Enabled)
     End Sub
 
-    Private Shared ReadOnly Packed As String() = {"Themes/Mi Tema.theme", "Themes/Mi Tema/aero.msstyles", "Themes/Mi Tema/shell/shellstyle.dll", "Themes/Mi Tema/en-us/aero.msstyles.mui", "Themes/Mi Tema/ico/pc.ico", "Themes/Mi Tema/cursors/arrow.cur", "Themes/Mi Tema/sound/ding.wav"}
+    Private Shared ReadOnly Packed As String() = {"Themes/Mi Tema.theme", "Themes/Mi Tema/aero.msstyles", "Themes/Mi Tema/shell/shellstyle.dll", "Themes/Mi Tema/en-us/aero.msstyles.mui", "Themes/Mi Tema/ico/pc.ico", "Themes/Mi Tema/cursors/arrow.cur", "Themes/Mi Tema/sound/ding.wav", "logon/Mi Tema/LogonApplicationSeven.exe", "logon/Mi Tema/backgroundDefault.jpg"}
 
     <Theory>
     <InlineData(True)>
@@ -147,14 +148,17 @@ Public Class StartupAndCreateTests
         Assert.Equal({message}, msgs)
     End Sub
 
-    <Fact>
-    Sub Create_XPStyleWithoutItsShellFolder_IsReportedByTheScriptAndTheCopy()
-        f.comboOS.SelectedIndex = 0
+    <Theory>
+    <InlineData(0, "no")>
+    <InlineData(1, "ok")>
+    Sub Create_AStyleWithoutItsShellFolder_TakesTheBundledOne_ButOnXPIsReported(ByVal os As Integer, ByVal result As String)
+        f.comboOS.SelectedIndex = os
         f.msstyle.FileName = Pick("luna.msstyles") : f.msstylesBox.Text = f.msstyle.FileName
         Invoke(f, "themebuttonreload_Click", f, EventArgs.Empty)
-        Assert.False(f.createFile.Enabled)
-        Assert.Equal("no", Invoke(f, "folderCopy", Path.Combine(dir, "out")))
-        Assert.Equal(2, msgs.Where(Function(m) m.StartsWith("No existe la carpeta Shell")).Count())
+        Assert.Equal(result = "ok", f.createFile.Enabled)
+        Assert.Equal(result, Invoke(f, "folderCopy", Path.Combine(dir, "out")))
+        Assert.Equal(result = "ok", File.Exists(Path.Combine(dir, "out/Themes/Mi Tema/shell/placeholder.txt")))
+        Assert.Equal(If(result = "ok", 0, 2), msgs.Where(Function(m) m.StartsWith("No existe la carpeta Shell")).Count())
     End Sub
 
     <Theory>
