@@ -1,4 +1,4 @@
-' Start-up (Inno Setup found or not, the ISSI panel and options, registration), a refused key,
+' Start-up (Inno Setup found or not, the ISSI panel and its folder notice, registration), a refused key,
 ' and Create to a folder, a ZIP and an installer, with the rules they rest on. Temp is a scratch
 ' folder for each test; picks are set up as the pick handlers leave them (dialog and box).
 Public Class StartupAndCreateTests
