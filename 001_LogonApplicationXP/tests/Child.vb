@@ -41,7 +41,15 @@ Friend Class Child
 
     ''' <summary>Waits for a window whose title matches the pattern and returns its title.</summary>
     Function WaitFor(ByVal title As String) As String
-        Return X("search --sync --onlyvisible --name """ & title & """ getwindowname %1")
+        ' A window can close between being found and being read (a dialog being built), so the
+        ' search is made again. It waits with --sync: Xvfb -terminate ends when its last client
+        ' leaves, so no search may come and go before the program has connected.
+        Dim name As String = Nothing
+        For i = 1 To 3
+            name = X("search --sync --onlyvisible --name """ & title & """ getwindowname %1")
+            If name IsNot Nothing Then Exit For
+        Next
+        Return name
     End Function
 
     Sub Click(ByVal title As String)
