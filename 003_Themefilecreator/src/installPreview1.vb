@@ -7,31 +7,7 @@ Public Class installPreview1
     End Sub
 
     Private Sub installPreview1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.Location = New Point(0, 0)
-        'to hide about button
-        If main.issiFeature Then
-            btnAbout.Visible = True
-        Else
-            btnAbout.Visible = False
-        End If
-
-        'Load welcome image: the ISSI one covers the whole page, the Inno Setup one the left side
-        If main.issiWelcomeBox.Text <> "" And main.issiFeature Then
-            PictureBox1.Size = New System.Drawing.Size(499, 314)
-            Label1.Visible = False
-            Label2.Visible = False
-            Try
-                PictureBox1.Image = Image.FromFile(main.issiWelcome.FileName)
-            Catch
-                MsgBox("Error al importar imagen de bienvenida", MsgBoxStyle.Exclamation, "Error de importación")
-            End Try
-        ElseIf main.innoImageBox.Text <> "" Then
-            Try
-                PictureBox1.Image = Image.FromFile(main.innoImage.FileName)
-            Catch
-                MsgBox("Error al importar imagen de bienvenida", MsgBoxStyle.Exclamation, "Error de importación")
-            End Try
-        End If
+        installPreviewMain.pageSide(Me, btnAbout, PictureBox1, Label1, Label2, main.issiWelcomeBox, main.issiWelcome, "de bienvenida")
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click

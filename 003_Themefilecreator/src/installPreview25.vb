@@ -7,34 +7,7 @@ Public Class installPreview25
     End Sub
 
     Private Sub installPreview25_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-
-        Me.Location = New Point(0, 0)
-        'to hide about button
-        If main.issiFeature Then
-            btnAbout.Visible = True
-        Else
-            btnAbout.Visible = False
-        End If
-
-        'Load Header image on install screen
-        If main.issiBannerBox.Text <> "" And main.issiFeature Then
-            PictureBox1.Size = New System.Drawing.Size(501, 55)
-            PictureBox1.Location = New Point(0, 0)
-
-            Label1.Visible = False
-            Label2.Visible = False
-            Try
-                PictureBox1.Image = Image.FromFile(main.issiBanner.FileName)
-            Catch
-                MsgBox("Error al importar imagen superior", MsgBoxStyle.Exclamation, "Error de importación")
-            End Try
-        ElseIf main.innoImage2Box.Text <> "" Then
-            Try
-                PictureBox1.Image = Image.FromFile(main.innoImage2.FileName)
-            Catch
-                MsgBox("Error al importar imagen superior", MsgBoxStyle.Exclamation, "Error de importación")
-            End Try
-        End If
+        installPreviewMain.pageHeader(Me, btnAbout, PictureBox1, Label1, Label2)
 
         ' The same components that innoScript writes in [components]: the theme always, the
         ' others only when their files are chosen.
