@@ -59,11 +59,16 @@ Public Class ControlHandlersTests
     Public Sub PickingFillsBoxDialogAndName()
         Dim dir = Path.Combine(Path.GetTempPath(), "themes-pick")
         Directory.CreateDirectory(dir)
-        For Each n In {"s.msstyles", "i.ico", "w.jpg", "c.ani", "d.wav", "b.wav"}
+        For Each n In {"s.msstyles", "i.ico", "w.jpg", "c.ani", "d.wav", "b.wav", "m.png", "p.scr", "k.cmf", "l.rtf"}
             File.WriteAllText(Path.Combine(dir, n), "x")
         Next
+        Using b As New Bitmap(8, 8)
+            b.Save(Path.Combine(dir, "logon.jpg"), Imaging.ImageFormat.Jpeg)
+        End Using
         File.Delete(Path.Combine(dir, "out.zip"))
         Using f = NewForm(2, "T")
+            f.Show()
+            f.TabControl1.SelectedTab = f.TabPage8
             Dim preview = f.picturePc.Image
             PickWith(f.Button1, f.msstyle, Path.Combine(dir, "s.msstyles"))
             PickWith(f.icobutton1, f.ico1, Path.Combine(dir, "i.ico"))
@@ -72,10 +77,23 @@ Public Class ControlHandlersTests
             PickWith(f.soundButton2, f.sound2, Path.Combine(dir, "d.wav"))
             PickWith(f.soundButton18, f.sound18, Path.Combine(dir, "b.wav"))
             PickWith(f.savebuttonZIP, f.SaveFileZIP, Path.Combine(dir, "out.zip"))
-            Assert.Equal({"s.msstyles", "i.ico", "w.jpg", "c.ani", "d.wav", "b.wav"},
-                         {f.msstylesName, f.icoFileName1, f.wallpaperName, f.cursorFileName15, f.soundFileName2, f.soundFileName18})
-            Assert.Equal({f.msstyle.FileName, f.ico1.FileName, f.wallpaper1.FileName, f.cursor15.FileName, f.sound2.FileName, f.sound18.FileName, f.SaveFileZIP.FileName},
-                         {f.msstylesBox.Text, f.icoBox1.Text, f.wallbox1.Text, f.cursorbox15.Text, f.soundbox2.Text, f.soundbox18.Text, f.saveboxzip.Text})
+            PickWith(f.btnBrandSeven, f.Brand, Path.Combine(dir, "m.png"))
+            PickWith(f.btnScreenSaver, f.screensaver, Path.Combine(dir, "p.scr"))
+            PickWith(f.btnCMF1, f.CMF1, Path.Combine(dir, "k.cmf"))
+            PickWith(f.innoLicenceButton, f.innoLicence, Path.Combine(dir, "l.rtf"))
+            PickWith(f.btnLogonSeven, f.logonSeven, Path.Combine(dir, "logon.jpg"))
+            Assert.Equal({"s.msstyles", "i.ico", "w.jpg", "c.ani", "d.wav", "b.wav", "m.png"},
+                         {f.msstylesName, f.icoFileName1, f.wallpaperName, f.cursorFileName15, f.soundFileName2, f.soundFileName18, f.brandName})
+            Assert.Equal({f.msstyle.FileName, f.ico1.FileName, f.wallpaper1.FileName, f.cursor15.FileName, f.sound2.FileName, f.sound18.FileName, f.SaveFileZIP.FileName,
+                          f.Brand.FileName, f.screensaver.FileName, f.CMF1.FileName, f.innoLicence.FileName, f.logonSeven.FileName, f.logonSeven.FileName},
+                         {f.msstylesBox.Text, f.icoBox1.Text, f.wallbox1.Text, f.cursorbox15.Text, f.soundbox2.Text, f.soundbox18.Text, f.saveboxzip.Text,
+                          f.txtBrand.Text, f.txtScreenSaver.Text, f.txtCMF1.Text, f.innoLicenceBox.Text, f.txtLogonSeven.Text, f.logonSevenPath})
+            Assert.Equal({"p.scr", "k.cmf", "l.rtf"}, {f.txtScreenSaver.Text, f.txtCMF1.Text, f.innoLicenceBox.Text}.Select(AddressOf Path.GetFileName))
+            ' The logon image's test link shows once a small image is taken.
+            Assert.True(f.LinkLabel8.Visible)
+            Raise(f.XLogonSeven, "OnClick")
+            Assert.Equal("", f.logonSeven.FileName & f.txtLogonSeven.Text)
+            Assert.False(f.LinkLabel8.Visible)
             Assert.Equal(Path.Combine(dir, "c.ani"), f.cursor15.FileName)
             Assert.NotSame(preview, f.picturePc.Image)
             Assert.True(f.zipRadio.Checked)
@@ -93,13 +111,17 @@ Public Class ControlHandlersTests
             f.soundbox18.Text = "t.wav" : f.soundFileName18 = "t.wav"
             f.SaveFileZIP.FileName = "o.zip" : f.saveboxzip.Text = "o.zip"
             f.innoIco.FileName = "s.ico" : f.innoIcoBox.Text = "s.ico"
-            For Each b As Control In {f.stylesX, f.TX3, f.WX1, f.CX15, f.SX17, f.SX18, f.outputX1, f.outputX7}
+            f.Brand.FileName = "m.png" : f.txtBrand.Text = "m.png" : f.brandName = "m.png"
+            f.screensaver.FileName = "p.scr" : f.txtScreenSaver.Text = "p.scr"
+            f.CMF1.FileName = "k.cmf" : f.txtCMF1.Text = "k.cmf"
+            For Each b As Control In {f.stylesX, f.TX3, f.WX1, f.CX15, f.SX17, f.SX18, f.outputX1, f.outputX7, f.XBrandSeven, f.XbtnScreenSaver, f.XbtnCMF1}
                 Raise(b, "OnClick")
             Next
             For Each v In {f.msstyle.FileName, f.msstylesBox.Text, f.msstylesName, f.ico3.FileName, f.icoBox3.Text, f.icoFileName3,
                            f.wallpaper1.FileName, f.wallbox1.Text, f.wallpaperName, f.cursor15.FileName, f.cursorbox15.Text, f.cursorFileName15,
                            f.sound17.FileName, f.soundbox17.Text, f.soundFileName17, f.soundbox18.Text, f.soundFileName18,
-                           f.SaveFileZIP.FileName, f.saveboxzip.Text, f.innoIco.FileName, f.innoIcoBox.Text}
+                           f.SaveFileZIP.FileName, f.saveboxzip.Text, f.innoIco.FileName, f.innoIcoBox.Text,
+                           f.Brand.FileName, f.txtBrand.Text, f.brandName, f.screensaver.FileName, f.txtScreenSaver.Text, f.CMF1.FileName, f.txtCMF1.Text}
                 Assert.Equal("", v)
             Next
         End Using
@@ -218,6 +240,25 @@ Public Class ControlHandlersTests
             CreateScripts(f)
             Assert.Contains(tile & vbCrLf, f.themebox1.Text)
             Assert.Contains(style & vbCrLf & "Pattern=", f.themebox1.Text)
+        End Using
+    End Sub
+
+    ' Activating the logon plug-in finds it in the Logon folder beside the program (XP, Vista,
+    ' 7) and opens the image group; 8 and 8.1 have none yet.
+    <Theory>
+    <InlineData(0, "Logon activado correctamente")>
+    <InlineData(1, "Logon activado correctamente")>
+    <InlineData(2, "Logon activado correctamente")>
+    <InlineData(3, "Logon aun no implementado en windows 8.")>
+    <InlineData(4, "Logon aun no implementado en windows 8.1.")>
+    Public Sub LogonPlugInActivation(os As Integer, message As String)
+        Using f = NewForm(os, "T")
+            f.Show()
+            f.TabControl1.SelectedTab = f.TabPage8
+            f.GroupLogonSeven.Visible = False
+            Assert.Equal(message, Handlers.MessageOf(f, "btnActiveLogon_Click"))
+            Assert.Equal(os < 3, f.GroupLogonSeven.Visible)
+            Assert.Equal(os >= 3, f.groupLogonNotAvailable.Visible)
         End Using
     End Sub
 
