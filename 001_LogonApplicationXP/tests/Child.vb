@@ -75,18 +75,23 @@ Friend Module Handlers
 
     ''' <summary>Calls a handler that shows a MsgBox, closes the box from a timer and returns its message.</summary>
     Function MessageOf(ByVal f As Form, ByVal handler As String) As String
-        Dim text As String = Nothing
-        Using t As New Timer With {.Interval = 300}
+        Return Boxes(Sub() Raise(f, handler)).Select(Function(b) b.Text).LastOrDefault()
+    End Function
+
+    ''' <summary>Runs act while a timer closes each message box it opens; returns their titles and messages in order.</summary>
+    Function Boxes(ByVal act As Action) As List(Of (Title As String, Text As String))
+        Dim seen As New List(Of (Title As String, Text As String))
+        Using t As New Timer With {.Interval = 200}
             AddHandler t.Tick, Sub()
-                                   For Each box In Application.OpenForms.Cast(Of Form)().ToList()
+                                   For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(b) Not b.InvokeRequired).ToList()
                                        ' Mono's message box form keeps its message in this field.
                                        Dim fi = box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                       If fi IsNot Nothing Then text = fi.GetValue(box) : box.Close()
+                                       If fi IsNot Nothing Then seen.Add((box.Text, fi.GetValue(box))) : box.Close()
                                    Next
                                End Sub
             t.Start()
-            Raise(f, handler)
+            act()
         End Using
-        Return text
+        Return seen
     End Function
 End Module

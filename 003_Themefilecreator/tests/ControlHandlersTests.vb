@@ -8,24 +8,9 @@ Public Class ControlHandlersTests
         m.Invoke(c, New Object() {EventArgs.Empty})
     End Sub
 
-    ' Runs act while a timer closes the first message box it opens; returns that box's title.
+    ' Runs act while a timer closes the message boxes it opens; returns the last one's title.
     Private Shared Function ClosingMsgBox(act As Action) As String
-        Dim seen As String = Nothing
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               For Each o As Form In Application.OpenForms
-                                   If o.GetType().Name = "MessageBoxForm" AndAlso Not o.InvokeRequired Then
-                                       seen = o.Text
-                                       o.Close()
-                                       Exit For
-                                   End If
-                               Next
-                           End Sub
-        t.Start()
-        act()
-        t.Stop()
-        t.Dispose()
-        Return seen
+        Return Boxes(act).Select(Function(b) b.Title).LastOrDefault()
     End Function
 
     ' Clicks the button and, as a user would, answers the file dialog it opens with file (the

@@ -23,16 +23,9 @@ Public Class StartupAndCreateTests
 
     ''' <summary>Calls a Private member, closing each message box it opens and keeping its text in msgs.</summary>
     Private Function Invoke(ByVal target As Object, ByVal name As String, ByVal ParamArray args() As Object) As Object
-        Using t As New Timer With {.Interval = 200}
-            AddHandler t.Tick, Sub()
-                                   For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(b) Not b.InvokeRequired).ToList()
-                                       Dim fi = box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                       If fi IsNot Nothing Then msgs.Add(fi.GetValue(box)) : box.Close()
-                                   Next
-                               End Sub
-            t.Start()
-            Return target.GetType().GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).Invoke(target, args)
-        End Using
+        Dim result As Object = Nothing
+        msgs.AddRange(Boxes(Sub() result = target.GetType().GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).Invoke(target, args)).Select(Function(b) b.Text))
+        Return result
     End Function
 
     Private Function Pick(ByVal name As String) As String
