@@ -18,9 +18,9 @@ Public Class LogonApplicationXP
 
         ' The jpg is chosen over the bmp when both exist. A /f argument replaces either one.
         If My.Computer.FileSystem.FileExists(Application.StartupPath & "\backgroundDefault.jpg") = True Then
-            logonPath = Application.StartupPath & "\backgroundDefault.jpg"
+            logonPath = IO.Path.Combine(Application.StartupPath, "backgroundDefault.jpg")
         ElseIf My.Computer.FileSystem.FileExists(Application.StartupPath & "\backgroundDefault.bmp") = True Then
-            logonPath = Application.StartupPath & "\backgroundDefault.bmp"
+            logonPath = IO.Path.Combine(Application.StartupPath, "backgroundDefault.bmp")
         End If
 
         Dim Count As Integer

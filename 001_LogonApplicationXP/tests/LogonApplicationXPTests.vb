@@ -65,6 +65,22 @@ Public Class LogonApplicationXPTests
     End Sub
 
     <Fact>
+    Sub Start_WithO_ShowsBackgroundDefaultBesideTheProgram_AndAppliesWithIt()
+        Dim beside = Path.Combine(Bin, "backgroundDefault.jpg")
+        Using c = NewChild(), b As New Bitmap(64, 48)
+            b.Save(beside, Imaging.ImageFormat.Jpeg)
+            Try
+                c.Start(Program, "/o /sp")
+                c.Click("^Usar este Logon$")
+                Assert.True(c.Ended())
+                Assert.Equal("Logon1 sp", File.ReadAllText(Path.Combine(c.Dir, "resources", "logonXP.exe")))
+            Finally
+                File.Delete(beside)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
     Sub NextAndPrevious_MoveOneLayout()
         Using f As New Global.LogonApplicationXP.LogonApplicationXP()
             Raise(f, "NextButton_Click")

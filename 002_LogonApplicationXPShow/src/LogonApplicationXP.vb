@@ -15,9 +15,9 @@ Public Class LogonApplicationXP
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The .jpg file wins over the .bmp file when both are present.
         If My.Computer.FileSystem.FileExists(Application.StartupPath & "\backgroundDefault.jpg") Then
-            logonPath = Application.StartupPath & "\backgroundDefault.jpg"
+            logonPath = IO.Path.Combine(Application.StartupPath, "backgroundDefault.jpg")
         ElseIf My.Computer.FileSystem.FileExists(Application.StartupPath & "\backgroundDefault.bmp") Then
-            logonPath = Application.StartupPath & "\backgroundDefault.bmp"
+            logonPath = IO.Path.Combine(Application.StartupPath, "backgroundDefault.bmp")
         End If
 
         Dim splited As String()

@@ -16,6 +16,20 @@ Public Class LogonApplicationXPShowTests
         End Using
     End Sub
 
+    <Fact>
+    Sub Start_ShowsBackgroundDefaultBesideTheProgram_WithoutAsking()
+        Dim beside = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "backgroundDefault.jpg")
+        Using c As New Child(), b As New Bitmap(64, 48)
+            b.Save(beside, Imaging.ImageFormat.Jpeg)
+            Try
+                c.Start(Program, "")
+                Assert.Equal("Logon XP to use 1.0.0", c.WaitFor("^(Logon XP|Error$)"))
+            Finally
+                File.Delete(beside)
+            End Try
+        End Using
+    End Sub
+
     <Theory>
     <InlineData("Return", "^Buscar imagen$")>
     <InlineData("Tab Return", Nothing)>

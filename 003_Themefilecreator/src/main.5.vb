@@ -841,7 +841,7 @@ Partial Public Class main
         Dim Fail_Count_File As Integer
         ' Kept as Long so the JPEG quality goes into the EncoderParameter as a Long value.
         Dim myCount As Long = 70
-        Dim filePath As String = Environment.GetEnvironmentVariable("Temp") + "\backgroundDefault.jpg"
+        Dim filePath As String = IO.Path.Combine(Environment.GetEnvironmentVariable("Temp"), "backgroundDefault.jpg")
         Dim flag As Boolean = False
         Fail_Count_File = 0
 

@@ -90,13 +90,13 @@ Partial Public Class main
     End Sub
 
     ''' <summary>
-    ''' Moves the preview button and checkbox down to y=940 so they sit below the installer option
-    ''' controls being revealed. Also sets issiFeature, which records whether the installer options
-    ''' are in use.
+    ''' Moves the preview button and checkbox down below issiUrlBox, the lowest of the installer
+    ''' option controls being revealed, with the designer's gap. Also sets issiFeature, which
+    ''' records whether the installer options are in use.
     ''' </summary>
     Private Sub IssiOptionShow()
-        InstallPreview.Location = New Point(258, 940)
-        chkInstallerOptions.Location = New Point(45, 940)
+        InstallPreview.Location = New Point(258, issiUrlBox.Bottom + 15)
+        chkInstallerOptions.Location = New Point(45, issiUrlBox.Bottom + 15)
         Label82.Visible = True
         Label83.Visible = True
         Label84.Visible = True
@@ -137,12 +137,12 @@ Partial Public Class main
     End Sub
 
     ''' <summary>
-    ''' Reverses IssiOptionShow and returns the two controls to y=297 and y=301. It also hides
-    ''' issiPanelInfo, which IssiOptionShow never makes visible.
+    ''' Reverses IssiOptionShow and returns the two controls to just below innoImage2Box. It
+    ''' also hides issiPanelInfo, which IssiOptionShow never makes visible.
     ''' </summary>
     Private Sub issiOptionHide()
-        InstallPreview.Location = New Point(263, 297)
-        chkInstallerOptions.Location = New Point(45, 301)
+        InstallPreview.Location = New Point(263, innoImage2Box.Bottom + 6)
+        chkInstallerOptions.Location = New Point(45, innoImage2Box.Bottom + 10)
         Label82.Visible = False
         Label83.Visible = False
         Label84.Visible = False
@@ -253,6 +253,7 @@ Partial Public Class main
             If Not Directory.Exists(issiPath.SelectedPath) Then issiLblPathError.Visible = True
         Else
             GroupBox8.Visible = True
+            issiOptionHide()
         End If
         ' validateKey shows a message when it refuses, so it is only asked about a kept key.
         DTCKey = Registry.GetValue("HKEY_CURRENT_USER\Software\Themefilecreator", "Key", "")

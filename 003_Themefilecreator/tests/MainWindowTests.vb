@@ -116,6 +116,20 @@ Public Class MainWindowTests
         Assert.Equal(order, Walk(licence, components, back:=True))
     End Sub
 
+    ' Mono scales the designer's positions (see the notes); the two controls must still lie clear of
+    ' every other shown control on the Salida tab. Started without the compiler, the ISSI options are hidden.
+    <Theory>
+    <InlineData(False)>
+    <InlineData(True)>
+    Sub InstallerOptions_LeaveThePreviewButtonAndComponentsBoxClear(ByVal issi As Boolean)
+        If issi Then f.GetType().GetMethod("IssiOptionShow", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, Nothing) ' as main_Load does with the compiler
+        Assert.Equal(issi, Seen(f.issiUrlBox))
+        For Each c As Control In {f.InstallPreview, f.chkInstallerOptions}
+            Assert.True(Seen(c))
+            Assert.Empty(c.Parent.Controls.Cast(Of Control)().Where(Function(o) o IsNot c AndAlso o.Visible AndAlso o.Bounds.IntersectsWith(c.Bounds)).Select(Function(o) o.Name))
+        Next
+    End Sub
+
     <Fact>
     Sub Preview_WithoutSystem_AsksForOne()
         Assert.Equal("Seleccione algún sistema operativo", MessageOf(f, "InstallPreview_Click"))

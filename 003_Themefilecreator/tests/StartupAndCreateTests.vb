@@ -90,6 +90,20 @@ Public Class StartupAndCreateTests
     End Sub
 
     <Fact>
+    Sub LogonImage_OverTheLimit_IsCompressedIntoTemp()
+        Dim big = Path.Combine(dir, "big.jpg"), r As New Random(1)
+        Using b As New Bitmap(800, 600)
+            For x = 0 To 799 : For y = 0 To 599 : b.SetPixel(x, y, Color.FromArgb(r.Next(&H1000000) Or &HFF000000)) : Next : Next
+            b.Save(big, Imaging.ImageFormat.Jpeg)
+        End Using
+        Assert.True(New FileInfo(big).Length >= 250000)
+        Invoke(f, "SaveJPGWithCompressionSetting", big)
+        Assert.Empty(msgs)
+        Assert.Equal("Almacenado en temporal", f.txtLogonSeven.Text)
+        Assert.InRange(New FileInfo(Path.Combine(dir, "temp", "backgroundDefault.jpg")).Length, 1, 249999)
+    End Sub
+
+    <Fact>
     Sub Create_ToAFolder_CopiesTheThemeAndEveryPickedFile()
         f.folderRadio.Checked = True
         f.saveFolder.SelectedPath = Path.Combine(dir, "out")
