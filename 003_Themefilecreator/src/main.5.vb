@@ -426,114 +426,91 @@ Partial Public Class main
         extraWallpaperFolder.SelectedPath = ""
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        msstyle.Filter = "Estilo visual|*.msstyles"
-        msstyle.Title = "Buscar Estilo visual"
-        If msstyle.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            msstylesBox.Text = msstyle.FileName
-            msstylesName = onlyFileName(msstyle.FileName)
+    ''' <summary>
+    ''' Opens the dialog with its filter and title. On OK the box shows the path, fileName takes the
+    ''' file's name and True comes back.
+    ''' </summary>
+    Private Function pickFile(ByVal dialog As OpenFileDialog, ByVal box As TextBox, ByRef fileName As String, ByVal filter As String, ByVal title As String) As Boolean
+        dialog.Filter = filter
+        dialog.Title = title
+        If dialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            box.Text = dialog.FileName
+            fileName = onlyFileName(dialog.FileName)
+            Return True
         End If
+        Return False
+    End Function
+
+    Private Sub clearFile(ByVal dialog As OpenFileDialog, ByVal box As TextBox, ByRef fileName As String)
+        box.Text = ""
+        dialog.FileName = ""
+        fileName = ""
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        pickFile(msstyle, msstylesBox, msstylesName, "Estilo visual|*.msstyles", "Buscar Estilo visual")
     End Sub
 
     Private Sub stylesX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles stylesX.Click
-        msstylesBox.Text = ""
-        msstyle.FileName = ""
-        msstylesName = ""
+        clearFile(msstyle, msstylesBox, msstylesName)
     End Sub
 
     Private Sub icobutton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles icobutton1.Click
-        ico1.Filter = "Iconos|*.ico"
-        ico1.Title = "Buscar Icono"
-        If ico1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            icoBox1.Text = ico1.FileName
-            icoFileName1 = onlyFileName(ico1.FileName)
+        If pickFile(ico1, icoBox1, icoFileName1, "Iconos|*.ico", "Buscar Icono") Then
             picturePc.Image = LoadIconFromFile(ico1.FileName).ToBitmap()
         End If
     End Sub
 
     Private Sub TX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TX1.Click
-        icoBox1.Text = ""
-        ico1.FileName = ""
-        icoFileName1 = ""
+        clearFile(ico1, icoBox1, icoFileName1)
     End Sub
 
     Private Sub icobutton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles icobutton2.Click
-        ico2.Filter = "Iconos|*.ico"
-        ico2.Title = "Buscar Icono"
-        If ico2.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            icoBox2.Text = ico2.FileName
-            icoFileName2 = onlyFileName(ico2.FileName)
+        If pickFile(ico2, icoBox2, icoFileName2, "Iconos|*.ico", "Buscar Icono") Then
             pictureDocuments.Image = LoadIconFromFile(ico2.FileName).ToBitmap()
         End If
     End Sub
 
     Private Sub TX2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TX2.Click
-        icoBox2.Text = ""
-        ico2.FileName = ""
-        icoFileName2 = ""
+        clearFile(ico2, icoBox2, icoFileName2)
     End Sub
 
     Private Sub icobutton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles icobutton3.Click
-        ico3.Filter = "Iconos|*.ico"
-        ico3.Title = "Buscar Icono"
-        If ico3.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            icoBox3.Text = ico3.FileName
-            icoFileName3 = onlyFileName(ico3.FileName)
+        If pickFile(ico3, icoBox3, icoFileName3, "Iconos|*.ico", "Buscar Icono") Then
             PictureNetwork.Image = LoadIconFromFile(ico3.FileName).ToBitmap()
         End If
     End Sub
 
     Private Sub TX3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TX3.Click
-        icoBox3.Text = ""
-        ico3.FileName = ""
-        icoFileName3 = ""
+        clearFile(ico3, icoBox3, icoFileName3)
     End Sub
 
     Private Sub icobutton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles icobutton4.Click
-        ico4.Filter = "Iconos|*.ico"
-        ico4.Title = "Buscar Icono"
-        If ico4.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            icoBox4.Text = ico4.FileName
-            icoFileName4 = onlyFileName(ico4.FileName)
+        If pickFile(ico4, icoBox4, icoFileName4, "Iconos|*.ico", "Buscar Icono") Then
             pictureElements.Image = LoadIconFromFile(ico4.FileName).ToBitmap()
         End If
     End Sub
 
     Private Sub TX4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TX4.Click
-        icoBox4.Text = ""
-        ico4.FileName = ""
-        icoFileName4 = ""
+        clearFile(ico4, icoBox4, icoFileName4)
     End Sub
 
     Private Sub icobutton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles icobutton5.Click
-        ico5.Filter = "Iconos|*.ico"
-        ico5.Title = "Buscar Icono"
-        If ico5.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            icoBox5.Text = ico5.FileName
-            icoFileName5 = onlyFileName(ico5.FileName)
+        If pickFile(ico5, icoBox5, icoFileName5, "Iconos|*.ico", "Buscar Icono") Then
             pictureEmpty.Image = LoadIconFromFile(ico5.FileName).ToBitmap()
         End If
     End Sub
 
     Private Sub TX5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TX5.Click
-        icoBox5.Text = ""
-        ico5.FileName = ""
-        icoFileName5 = ""
+        clearFile(ico5, icoBox5, icoFileName5)
     End Sub
 
     Private Sub wall1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles wall1.Click
-        wallpaper1.Filter = "Imágenes|*.jpg;*.jpeg;*.bmp;*.png"
-        wallpaper1.Title = "Buscar Wallpaper"
-        If wallpaper1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            wallbox1.Text = wallpaper1.FileName
-            wallpaperName = onlyFileName(wallpaper1.FileName)
-        End If
+        pickFile(wallpaper1, wallbox1, wallpaperName, "Imágenes|*.jpg;*.jpeg;*.bmp;*.png", "Buscar Wallpaper")
     End Sub
 
     Private Sub WX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WX1.Click
-        wallbox1.Text = ""
-        wallpaper1.FileName = ""
-        wallpaperName = ""
+        clearFile(wallpaper1, wallbox1, wallpaperName)
     End Sub
 
     ''' <summary>

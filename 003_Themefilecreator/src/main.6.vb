@@ -609,228 +609,123 @@ Partial Public Class main
 
     '-------------------- CURSOR THEME SELECTOR ----------------------
     Private Sub cursorbutton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cursorbutton1.Click
-        cursor1.Filter = "Cursores|*.cur;*.ani"
-        cursor1.Title = "Buscar Cursor"
-        If cursor1.ShowDialog = Windows.Forms.DialogResult.OK Then
-            cursorbox1.Text = cursor1.FileName
-            cursorFileName1 = onlyFileName(cursor1.FileName)
-        End If
+        pickFile(cursor1, cursorbox1, cursorFileName1, "Cursores|*.cur;*.ani", "Buscar Cursor")
     End Sub
 
     Private Sub CX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CX1.Click
-        cursorbox1.Text = ""
-        cursor1.FileName = ""
-        cursorFileName1 = ""
+        clearFile(cursor1, cursorbox1, cursorFileName1)
     End Sub
 
     Private Sub cursorbutton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cursorbutton2.Click
-        cursor2.Filter = "Cursores|*.cur;*.ani"
-        cursor2.Title = "Buscar Cursor"
-        If cursor2.ShowDialog = Windows.Forms.DialogResult.OK Then
-            cursorbox2.Text = cursor2.FileName
-            cursorFileName2 = onlyFileName(cursor2.FileName)
-        End If
+        pickFile(cursor2, cursorbox2, cursorFileName2, "Cursores|*.cur;*.ani", "Buscar Cursor")
     End Sub
 
     Private Sub CX2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CX2.Click
-        cursorbox2.Text = ""
-        cursor2.FileName = ""
-        cursorFileName2 = ""
+        clearFile(cursor2, cursorbox2, cursorFileName2)
     End Sub
 
     Private Sub cursorbutton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cursorbutton3.Click
-        cursor3.Filter = "Cursores|*.cur;*.ani"
-        cursor3.Title = "Buscar Cursor"
-        If cursor3.ShowDialog = Windows.Forms.DialogResult.OK Then
-            cursorbox3.Text = cursor3.FileName
-            cursorFileName3 = onlyFileName(cursor3.FileName)
-        End If
+        pickFile(cursor3, cursorbox3, cursorFileName3, "Cursores|*.cur;*.ani", "Buscar Cursor")
     End Sub
 
     Private Sub CX3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CX3.Click
-        cursorbox3.Text = ""
-        cursor3.FileName = ""
-        cursorFileName3 = ""
+        clearFile(cursor3, cursorbox3, cursorFileName3)
     End Sub
 
     Private Sub cursorbutton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cursorbutton4.Click
-        cursor4.Filter = "Cursores|*.cur;*.ani"
-        cursor4.Title = "Buscar Cursor"
-        If cursor4.ShowDialog = Windows.Forms.DialogResult.OK Then
-            cursorbox4.Text = cursor4.FileName
-            cursorFileName4 = onlyFileName(cursor4.FileName)
-        End If
+        pickFile(cursor4, cursorbox4, cursorFileName4, "Cursores|*.cur;*.ani", "Buscar Cursor")
     End Sub
 
     Private Sub CX4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CX4.Click
-        cursorbox4.Text = ""
-        cursor4.FileName = ""
-        cursorFileName4 = ""
+        clearFile(cursor4, cursorbox4, cursorFileName4)
     End Sub
 
     Private Sub cursorbutton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cursorbutton5.Click
-        cursor5.Filter = "Cursores|*.cur;*.ani"
-        cursor5.Title = "Buscar Cursor"
-        If cursor5.ShowDialog = Windows.Forms.DialogResult.OK Then
-            cursorbox5.Text = cursor5.FileName
-            cursorFileName5 = onlyFileName(cursor5.FileName)
-        End If
+        pickFile(cursor5, cursorbox5, cursorFileName5, "Cursores|*.cur;*.ani", "Buscar Cursor")
     End Sub
 
     Private Sub CX5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CX5.Click
-        cursorbox5.Text = ""
-        cursor5.FileName = ""
-        cursorFileName5 = ""
+        clearFile(cursor5, cursorbox5, cursorFileName5)
     End Sub
 
     Private Sub cursorbutton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cursorbutton6.Click
-        cursor6.Filter = "Cursores|*.cur;*.ani"
-        cursor6.Title = "Buscar Cursor"
-        If cursor6.ShowDialog = Windows.Forms.DialogResult.OK Then
-            cursorbox6.Text = cursor6.FileName
-            cursorFileName6 = onlyFileName(cursor6.FileName)
-        End If
+        pickFile(cursor6, cursorbox6, cursorFileName6, "Cursores|*.cur;*.ani", "Buscar Cursor")
     End Sub
 
     Private Sub CX6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CX6.Click
-        cursorbox6.Text = ""
-        cursor6.FileName = ""
-        cursorFileName6 = ""
+        clearFile(cursor6, cursorbox6, cursorFileName6)
     End Sub
 
     Private Sub cursorbutton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cursorbutton7.Click
-        cursor7.Filter = "Cursores|*.cur;*.ani"
-        cursor7.Title = "Buscar Cursor"
-        If cursor7.ShowDialog = Windows.Forms.DialogResult.OK Then
-            cursorbox7.Text = cursor7.FileName
-            cursorFileName7 = onlyFileName(cursor7.FileName)
-        End If
+        pickFile(cursor7, cursorbox7, cursorFileName7, "Cursores|*.cur;*.ani", "Buscar Cursor")
     End Sub
 
     Private Sub CX7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CX7.Click
-        cursorbox7.Text = ""
-        cursor7.FileName = ""
-        cursorFileName7 = ""
+        clearFile(cursor7, cursorbox7, cursorFileName7)
     End Sub
 
     Private Sub cursorbutton8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cursorbutton8.Click
-        cursor8.Filter = "Cursores|*.cur;*.ani"
-        cursor8.Title = "Buscar Cursor"
-        If cursor8.ShowDialog = Windows.Forms.DialogResult.OK Then
-            cursorbox8.Text = cursor8.FileName
-            cursorFileName8 = onlyFileName(cursor8.FileName)
-        End If
+        pickFile(cursor8, cursorbox8, cursorFileName8, "Cursores|*.cur;*.ani", "Buscar Cursor")
     End Sub
 
     Private Sub CX8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CX8.Click
-        cursorbox8.Text = ""
-        cursor8.FileName = ""
-        cursorFileName8 = ""
+        clearFile(cursor8, cursorbox8, cursorFileName8)
     End Sub
 
     Private Sub cursorbutton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cursorbutton9.Click
-        cursor9.Filter = "Cursores|*.cur;*.ani"
-        cursor9.Title = "Buscar Cursor"
-        If cursor9.ShowDialog = Windows.Forms.DialogResult.OK Then
-            cursorbox9.Text = cursor9.FileName
-            cursorFileName9 = onlyFileName(cursor9.FileName)
-        End If
+        pickFile(cursor9, cursorbox9, cursorFileName9, "Cursores|*.cur;*.ani", "Buscar Cursor")
     End Sub
 
     Private Sub CX9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CX9.Click
-        cursorbox9.Text = ""
-        cursor9.FileName = ""
-        cursorFileName9 = ""
+        clearFile(cursor9, cursorbox9, cursorFileName9)
     End Sub
 
     Private Sub cursorbutton10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cursorbutton10.Click
-        cursor10.Filter = "Cursores|*.cur;*.ani"
-        cursor10.Title = "Buscar Cursor"
-        If cursor10.ShowDialog = Windows.Forms.DialogResult.OK Then
-            cursorbox10.Text = cursor10.FileName
-            cursorFileName10 = onlyFileName(cursor10.FileName)
-        End If
+        pickFile(cursor10, cursorbox10, cursorFileName10, "Cursores|*.cur;*.ani", "Buscar Cursor")
     End Sub
 
     Private Sub CX10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CX10.Click
-        cursorbox10.Text = ""
-        cursor10.FileName = ""
-        cursorFileName10 = ""
+        clearFile(cursor10, cursorbox10, cursorFileName10)
     End Sub
 
     Private Sub cursorbutton11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cursorbutton11.Click
-        cursor11.Filter = "Cursores|*.cur;*.ani"
-        cursor11.Title = "Buscar Cursor"
-        If cursor11.ShowDialog = Windows.Forms.DialogResult.OK Then
-            cursorbox11.Text = cursor11.FileName
-            cursorFileName11 = onlyFileName(cursor11.FileName)
-        End If
+        pickFile(cursor11, cursorbox11, cursorFileName11, "Cursores|*.cur;*.ani", "Buscar Cursor")
     End Sub
 
     Private Sub CX11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CX11.Click
-        cursorbox11.Text = ""
-        cursor11.FileName = ""
-        cursorFileName11 = ""
+        clearFile(cursor11, cursorbox11, cursorFileName11)
     End Sub
 
     Private Sub cursorbutton12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cursorbutton12.Click
-        cursor12.Filter = "Cursores|*.cur;*.ani"
-        cursor12.Title = "Buscar Cursor"
-        If cursor12.ShowDialog = Windows.Forms.DialogResult.OK Then
-            cursorbox12.Text = cursor12.FileName
-            cursorFileName12 = onlyFileName(cursor12.FileName)
-        End If
+        pickFile(cursor12, cursorbox12, cursorFileName12, "Cursores|*.cur;*.ani", "Buscar Cursor")
     End Sub
 
     Private Sub CX12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CX12.Click
-        cursorbox12.Text = ""
-        cursor12.FileName = ""
-        cursorFileName12 = ""
+        clearFile(cursor12, cursorbox12, cursorFileName12)
     End Sub
 
     Private Sub cursorbutton13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cursorbutton13.Click
-        cursor13.Filter = "Cursores|*.cur;*.ani"
-        cursor13.Title = "Buscar Cursor"
-        If cursor13.ShowDialog = Windows.Forms.DialogResult.OK Then
-            cursorbox13.Text = cursor13.FileName
-            cursorFileName13 = onlyFileName(cursor13.FileName)
-        End If
+        pickFile(cursor13, cursorbox13, cursorFileName13, "Cursores|*.cur;*.ani", "Buscar Cursor")
     End Sub
 
     Private Sub CX13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CX13.Click
-        cursorbox13.Text = ""
-        cursor13.FileName = ""
-        cursorFileName13 = ""
+        clearFile(cursor13, cursorbox13, cursorFileName13)
     End Sub
 
     Private Sub cursorbutton14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cursorbutton14.Click
-        cursor14.Filter = "Cursores|*.cur;*.ani"
-        cursor14.Title = "Buscar Cursor"
-        If cursor14.ShowDialog = Windows.Forms.DialogResult.OK Then
-            cursorbox14.Text = cursor14.FileName
-            cursorFileName14 = onlyFileName(cursor14.FileName)
-        End If
+        pickFile(cursor14, cursorbox14, cursorFileName14, "Cursores|*.cur;*.ani", "Buscar Cursor")
     End Sub
 
     Private Sub CX14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CX14.Click
-        cursorbox14.Text = ""
-        cursor14.FileName = ""
-        cursorFileName14 = ""
+        clearFile(cursor14, cursorbox14, cursorFileName14)
     End Sub
 
     Private Sub cursorbutton15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cursorbutton15.Click
-        cursor15.Filter = "Cursores|*.cur;*.ani"
-        cursor15.Title = "Buscar Cursor"
-        If cursor15.ShowDialog = Windows.Forms.DialogResult.OK Then
-            cursorbox15.Text = cursor15.FileName
-            cursorFileName15 = onlyFileName(cursor15.FileName)
-        End If
+        pickFile(cursor15, cursorbox15, cursorFileName15, "Cursores|*.cur;*.ani", "Buscar Cursor")
     End Sub
 
     Private Sub CX15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CX15.Click
-        cursorbox15.Text = ""
-        cursor15.FileName = ""
-        cursorFileName15 = ""
+        clearFile(cursor15, cursorbox15, cursorFileName15)
     End Sub
 
     '-------------------- SOUND THEME SELECTOR ----------------------
@@ -851,258 +746,139 @@ Partial Public Class main
     End Sub
 
     Private Sub soundButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles soundButton1.Click
-        sound1.Filter = "Sonidos|*.wav"
-        sound1.Title = "Buscar Archivo de sonido"
-        If sound1.ShowDialog = Windows.Forms.DialogResult.OK Then
-            soundbox1.Text = sound1.FileName
-            soundFileName1 = onlyFileName(sound1.FileName)
-        End If
+        pickFile(sound1, soundbox1, soundFileName1, "Sonidos|*.wav", "Buscar Archivo de sonido")
     End Sub
 
     Private Sub SX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SX1.Click
-        soundbox1.Text = ""
-        sound1.FileName = ""
-        soundFileName1 = ""
+        clearFile(sound1, soundbox1, soundFileName1)
     End Sub
 
     Private Sub soundButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles soundButton2.Click
-        sound2.Filter = "Sonidos|*.wav"
-        sound2.Title = "Buscar Archivo de sonido"
-        If sound2.ShowDialog = Windows.Forms.DialogResult.OK Then
-            soundbox2.Text = sound2.FileName
-            soundFileName2 = onlyFileName(sound2.FileName)
-        End If
+        pickFile(sound2, soundbox2, soundFileName2, "Sonidos|*.wav", "Buscar Archivo de sonido")
     End Sub
 
     Private Sub SX2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SX2.Click
-        soundbox2.Text = ""
-        sound2.FileName = ""
-        soundFileName2 = ""
+        clearFile(sound2, soundbox2, soundFileName2)
     End Sub
 
     Private Sub soundButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles soundButton3.Click
-        sound3.Filter = "Sonidos|*.wav"
-        sound3.Title = "Buscar Archivo de sonido"
-        If sound3.ShowDialog = Windows.Forms.DialogResult.OK Then
-            soundbox3.Text = sound3.FileName
-            soundFileName3 = onlyFileName(sound3.FileName)
-        End If
+        pickFile(sound3, soundbox3, soundFileName3, "Sonidos|*.wav", "Buscar Archivo de sonido")
     End Sub
 
     Private Sub SX3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SX3.Click
-        soundbox3.Text = ""
-        sound3.FileName = ""
-        soundFileName3 = ""
+        clearFile(sound3, soundbox3, soundFileName3)
     End Sub
 
     Private Sub soundButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles soundButton4.Click
-        sound4.Filter = "Sonidos|*.wav"
-        sound4.Title = "Buscar Archivo de sonido"
-        If sound4.ShowDialog = Windows.Forms.DialogResult.OK Then
-            soundbox4.Text = sound4.FileName
-            soundFileName4 = onlyFileName(sound4.FileName)
-        End If
+        pickFile(sound4, soundbox4, soundFileName4, "Sonidos|*.wav", "Buscar Archivo de sonido")
     End Sub
 
     Private Sub SX4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SX4.Click
-        soundbox4.Text = ""
-        sound4.FileName = ""
-        soundFileName4 = ""
+        clearFile(sound4, soundbox4, soundFileName4)
     End Sub
 
     Private Sub soundButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles soundButton5.Click
-        sound5.Filter = "Sonidos|*.wav"
-        sound5.Title = "Buscar Archivo de sonido"
-        If sound5.ShowDialog = Windows.Forms.DialogResult.OK Then
-            soundbox5.Text = sound5.FileName
-            soundFileName5 = onlyFileName(sound5.FileName)
-        End If
+        pickFile(sound5, soundbox5, soundFileName5, "Sonidos|*.wav", "Buscar Archivo de sonido")
     End Sub
 
     Private Sub SX5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SX5.Click
-        soundbox5.Text = ""
-        sound5.FileName = ""
-        soundFileName5 = ""
+        clearFile(sound5, soundbox5, soundFileName5)
     End Sub
 
     Private Sub soundButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles soundButton6.Click
-        sound6.Filter = "Sonidos|*.wav"
-        sound6.Title = "Buscar Archivo de sonido"
-        If sound6.ShowDialog = Windows.Forms.DialogResult.OK Then
-            soundbox6.Text = sound6.FileName
-            soundFileName6 = onlyFileName(sound6.FileName)
-        End If
+        pickFile(sound6, soundbox6, soundFileName6, "Sonidos|*.wav", "Buscar Archivo de sonido")
     End Sub
 
     Private Sub SX6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SX6.Click
-        soundbox6.Text = ""
-        sound6.FileName = ""
-        soundFileName6 = ""
+        clearFile(sound6, soundbox6, soundFileName6)
     End Sub
 
     Private Sub soundButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles soundButton7.Click
-        sound7.Filter = "Sonidos|*.wav"
-        sound7.Title = "Buscar Archivo de sonido"
-        If sound7.ShowDialog = Windows.Forms.DialogResult.OK Then
-            soundbox7.Text = sound7.FileName
-            soundFileName7 = onlyFileName(sound7.FileName)
-        End If
+        pickFile(sound7, soundbox7, soundFileName7, "Sonidos|*.wav", "Buscar Archivo de sonido")
     End Sub
 
     Private Sub SX7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SX7.Click
-        soundbox7.Text = ""
-        sound7.FileName = ""
-        soundFileName7 = ""
+        clearFile(sound7, soundbox7, soundFileName7)
     End Sub
 
     Private Sub soundButton8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles soundButton8.Click
-        sound8.Filter = "Sonidos|*.wav"
-        sound8.Title = "Buscar Archivo de sonido"
-        If sound8.ShowDialog = Windows.Forms.DialogResult.OK Then
-            soundbox8.Text = sound8.FileName
-            soundFileName8 = onlyFileName(sound8.FileName)
-        End If
+        pickFile(sound8, soundbox8, soundFileName8, "Sonidos|*.wav", "Buscar Archivo de sonido")
     End Sub
 
     Private Sub SX8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SX8.Click
-        soundbox8.Text = ""
-        sound8.FileName = ""
-        soundFileName8 = ""
+        clearFile(sound8, soundbox8, soundFileName8)
     End Sub
 
     Private Sub soundButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles soundButton9.Click
-        sound9.Filter = "Sonidos|*.wav"
-        sound9.Title = "Buscar Archivo de sonido"
-        If sound9.ShowDialog = Windows.Forms.DialogResult.OK Then
-            soundbox9.Text = sound9.FileName
-            soundFileName9 = onlyFileName(sound9.FileName)
-        End If
+        pickFile(sound9, soundbox9, soundFileName9, "Sonidos|*.wav", "Buscar Archivo de sonido")
     End Sub
 
     Private Sub SX9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SX9.Click
-        soundbox9.Text = ""
-        sound9.FileName = ""
-        soundFileName9 = ""
+        clearFile(sound9, soundbox9, soundFileName9)
     End Sub
 
     Private Sub soundButton10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles soundButton10.Click
-        sound10.Filter = "Sonidos|*.wav"
-        sound10.Title = "Buscar Archivo de sonido"
-        If sound10.ShowDialog = Windows.Forms.DialogResult.OK Then
-            soundbox10.Text = sound10.FileName
-            soundFileName10 = onlyFileName(sound10.FileName)
-        End If
+        pickFile(sound10, soundbox10, soundFileName10, "Sonidos|*.wav", "Buscar Archivo de sonido")
     End Sub
 
     Private Sub SX10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SX10.Click
-        soundbox10.Text = ""
-        sound10.FileName = ""
-        soundFileName10 = ""
+        clearFile(sound10, soundbox10, soundFileName10)
     End Sub
 
     Private Sub soundButton11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles soundButton11.Click
-        sound11.Filter = "Sonidos|*.wav"
-        sound11.Title = "Buscar Archivo de sonido"
-        If sound11.ShowDialog = Windows.Forms.DialogResult.OK Then
-            soundbox11.Text = sound11.FileName
-            soundFileName11 = onlyFileName(sound11.FileName)
-        End If
+        pickFile(sound11, soundbox11, soundFileName11, "Sonidos|*.wav", "Buscar Archivo de sonido")
     End Sub
 
     Private Sub SX11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SX11.Click
-        soundbox11.Text = ""
-        sound11.FileName = ""
-        soundFileName11 = ""
+        clearFile(sound11, soundbox11, soundFileName11)
     End Sub
 
     Private Sub soundButton12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles soundButton12.Click
-        sound12.Filter = "Sonidos|*.wav"
-        sound12.Title = "Buscar Archivo de sonido"
-        If sound12.ShowDialog = Windows.Forms.DialogResult.OK Then
-            soundbox12.Text = sound12.FileName
-            soundFileName12 = onlyFileName(sound12.FileName)
-        End If
+        pickFile(sound12, soundbox12, soundFileName12, "Sonidos|*.wav", "Buscar Archivo de sonido")
     End Sub
 
     Private Sub SX12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SX12.Click
-        soundbox12.Text = ""
-        sound12.FileName = ""
-        soundFileName12 = ""
+        clearFile(sound12, soundbox12, soundFileName12)
     End Sub
 
     Private Sub soundButton13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles soundButton13.Click
-        sound13.Filter = "Sonidos|*.wav"
-        sound13.Title = "Buscar Archivo de sonido"
-        If sound13.ShowDialog = Windows.Forms.DialogResult.OK Then
-            soundbox13.Text = sound13.FileName
-            soundFileName13 = onlyFileName(sound13.FileName)
-        End If
+        pickFile(sound13, soundbox13, soundFileName13, "Sonidos|*.wav", "Buscar Archivo de sonido")
     End Sub
 
     Private Sub SX13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SX13.Click
-        soundbox13.Text = ""
-        sound13.FileName = ""
-        soundFileName13 = ""
+        clearFile(sound13, soundbox13, soundFileName13)
     End Sub
 
     Private Sub soundButton14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles soundButton14.Click
-        sound14.Filter = "Sonidos|*.wav"
-        sound14.Title = "Buscar Archivo de sonido"
-        If sound14.ShowDialog = Windows.Forms.DialogResult.OK Then
-            soundbox14.Text = sound14.FileName
-            soundFileName14 = onlyFileName(sound14.FileName)
-        End If
+        pickFile(sound14, soundbox14, soundFileName14, "Sonidos|*.wav", "Buscar Archivo de sonido")
     End Sub
 
     Private Sub SX14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SX14.Click
-        soundbox14.Text = ""
-        sound14.FileName = ""
-        soundFileName14 = ""
+        clearFile(sound14, soundbox14, soundFileName14)
     End Sub
 
     Private Sub soundButton15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles soundButton15.Click
-        sound15.Filter = "Sonidos|*.wav"
-        sound15.Title = "Buscar Archivo de sonido"
-        If sound15.ShowDialog = Windows.Forms.DialogResult.OK Then
-            soundbox15.Text = sound15.FileName
-            soundFileName15 = onlyFileName(sound15.FileName)
-        End If
+        pickFile(sound15, soundbox15, soundFileName15, "Sonidos|*.wav", "Buscar Archivo de sonido")
     End Sub
 
     Private Sub SX15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SX15.Click
-        soundbox15.Text = ""
-        sound15.FileName = ""
-        soundFileName15 = ""
+        clearFile(sound15, soundbox15, soundFileName15)
     End Sub
 
     Private Sub soundButton16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles soundButton16.Click
-        sound16.Filter = "Sonidos|*.wav"
-        sound16.Title = "Buscar Archivo de sonido"
-        If sound16.ShowDialog = Windows.Forms.DialogResult.OK Then
-            soundbox16.Text = sound16.FileName
-            soundFileName16 = onlyFileName(sound16.FileName)
-        End If
+        pickFile(sound16, soundbox16, soundFileName16, "Sonidos|*.wav", "Buscar Archivo de sonido")
     End Sub
 
     Private Sub SX16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SX16.Click
-        soundbox16.Text = ""
-        sound16.FileName = ""
-        soundFileName16 = ""
+        clearFile(sound16, soundbox16, soundFileName16)
     End Sub
 
     Private Sub soundButton17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles soundButton17.Click
-        sound17.Filter = "Sonidos|*.wav"
-        sound17.Title = "Buscar Archivo de sonido"
-        If sound17.ShowDialog = Windows.Forms.DialogResult.OK Then
-            soundbox17.Text = sound17.FileName
-            soundFileName17 = onlyFileName(sound17.FileName)
-        End If
+        pickFile(sound17, soundbox17, soundFileName17, "Sonidos|*.wav", "Buscar Archivo de sonido")
     End Sub
 
     Private Sub SX17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SX17.Click
-        soundbox17.Text = ""
-        sound17.FileName = ""
-        soundFileName17 = ""
+        clearFile(sound17, soundbox17, soundFileName17)
     End Sub
 
     'LOGON
