@@ -52,10 +52,13 @@ Public Class LogonApplicationXP
                         ' after it rather than treating it as an option.
                         Count = Count + 1
                     End If
-                    If Strings.Left(Args(Count), 1) = "/" Then
+                    ' After "Filename not specified." there is no token to check. A switch in place
+                    ' of the filename is stepped back onto, so the loop still reads it as a switch.
+                    If ArgFlag And Strings.Left(Args(Count), 1) = "/" Then
                         MsgBox("Invalid filename.")
                         ArgFlag = False
-                    Else
+                        Count = Count - 1
+                    ElseIf ArgFlag Then
                         logonPath = Args(Count)
                     End If
                 Case "/en"
@@ -82,6 +85,8 @@ SkipMe:
 
             End Select
         Next Count
+        ' A path given in quotes, as one with spaces usually is, keeps its quotes in Command().
+        logonPath = Replace(logonPath, """", "")
 
         ' With /o, an image that is missing or unreadable ends the program. Otherwise logonPath is
         ' cleared so the file dialog below asks for one.
@@ -314,9 +319,22 @@ SkipMe:
     Private Sub applySelectedLogon(ByVal idnumber As Integer)
         Dim im1 As Bitmap = CType(Image.FromFile(logonPath), Bitmap)
         Dim respass As String = Environment.GetEnvironmentVariable("windir") & "\resources\logonXP.exe"
-        im1.Save(Environment.GetEnvironmentVariable("Temp") & "\backgroundDefaultXP.bmp", System.Drawing.Imaging.ImageFormat.Bmp)
-        ' FileMode.Create overwrites any logonXP.exe left by an earlier apply.
-        Dim writer As New BinaryWriter(File.Open(respass, FileMode.Create, FileAccess.Write))
+        Dim writer As BinaryWriter
+        ' Without write access to Temp or the resources folder the apply stops here with a
+        ' message, and the program stays open.
+        Try
+            im1.Save(Environment.GetEnvironmentVariable("Temp") & "\backgroundDefaultXP.bmp", System.Drawing.Imaging.ImageFormat.Bmp)
+            ' FileMode.Create overwrites any logonXP.exe left by an earlier apply.
+            writer = New BinaryWriter(File.Open(respass, FileMode.Create, FileAccess.Write))
+        Catch
+            Select Case languageapp
+                Case "sp"
+                    MsgBox("Error al aplicar.", MsgBoxStyle.Exclamation, "Error")
+                Case "en"
+                    MsgBox("Apply error.", MsgBoxStyle.Exclamation, "Error")
+            End Select
+            Exit Sub
+        End Try
         Select Case idnumber
             Case 1
                 If languageapp = "sp" Then

@@ -28,6 +28,7 @@ Public Class LogonApplicationXPTests
     <InlineData("/f bg.bmp /sp", "Logon XP a usar 1.0.0")>
     <InlineData("/sp /f bg.bmp /en", "Logon XP to use 1.0.0")>
     <InlineData("/f my pic.bmp /sp", "Logon XP a usar 1.0.0")>
+    <InlineData("/f ""my pic.bmp"" /sp", "Logon XP a usar 1.0.0")>
     Sub Start_ShowsTheImageFromF_InTheLanguageGiven_SizedFromTheScreen(ByVal args As String, ByVal title As String)
         Using c = NewChild()
             File.Copy(Path.Combine(c.Dir, "bg.bmp"), Path.Combine(c.Dir, "my pic.bmp"))
@@ -124,6 +125,19 @@ Public Class LogonApplicationXPTests
             ' Mono passes the argument string on as a shell would, so the backslashes are gone here.
             Dim edits = File.ReadAllLines(Path.Combine(Bin, "BmpResEditor.log"))
             Assert.Contains(edits, Function(l) l.StartsWith("/f|" & c.Dir) AndAlso l.Contains("logonXP.exe|/r|") AndAlso l.EndsWith("backgroundDefaultXP.bmp|100|1033"))
+        End Using
+    End Sub
+
+    <Fact>
+    Sub Apply_ThatCannotWriteTheProgram_ShowsAnError_AndStaysOpen()
+        Using c = NewChild()
+            ' A folder in the program's place refuses the write, as a resources folder without rights does.
+            Directory.CreateDirectory(Path.Combine(c.Dir, "resources", "logonXP.exe"))
+            c.Start(Program, "/f bg.bmp")
+            c.Click("^Use this logon$")
+            Assert.Equal("Error", c.WaitFor("^Error$"))
+            Assert.False(c.Proc.HasExited)
+            Assert.False(Locked(c))
         End Using
     End Sub
 
