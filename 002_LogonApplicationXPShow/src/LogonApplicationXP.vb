@@ -31,7 +31,7 @@ Public Class LogonApplicationXP
             commands = LCase(splited(tempCom))
             Select Case commands
                 Case "/o"
-                    onlyDtc = False
+                    onlyDtc = True
                 Case "/d"
                 Case "/f"
                     If tempCom = UBound(splited) Then
@@ -43,10 +43,13 @@ Public Class LogonApplicationXP
                         ' token, so it is not also read as a switch.
                         tempCom = tempCom + 1
                     End If
-                    If Microsoft.VisualBasic.Left(splited(tempCom), 1) = "/" Then
+                    ' After "Filename not specified." there is no token to check. A switch in place
+                    ' of the filename is stepped back onto, so the loop still reads it as a switch.
+                    If bypass And Microsoft.VisualBasic.Left(splited(tempCom), 1) = "/" Then
                         MsgBox("Invalid filename.")
                         bypass = False
-                    Else
+                        tempCom = tempCom - 1
+                    ElseIf bypass Then
                         logonPath = splited(tempCom)
                     End If
                 Case "/en"
@@ -67,6 +70,8 @@ Public Class LogonApplicationXP
                     End If
             End Select
         Next tempCom
+        ' A path given in quotes, as one with spaces usually is, keeps its quotes in Command().
+        logonPath = Replace(logonPath, """", "")
         ' When no default picture exists and /f was not given, logonPath is still Nothing, so the
         ' load fails and the Catch clears the path, which leads to the prompt below.
         Try

@@ -4,8 +4,10 @@ Public Class LogonApplicationXPShowTests
     <Theory>
     <InlineData("/f bg.bmp /sp", "Logon XP a usar 1.0.0")>
     <InlineData("/sp /f bg.bmp /en", "Logon XP to use 1.0.0")>
+    <InlineData("/f ""my pic.bmp"" /sp", "Logon XP a usar 1.0.0")>
     Sub Start_ShowsTheImageFromF_InTheLanguageGiven_SizedFromTheScreen(ByVal args As String, ByVal title As String)
         Using c As New Child()
+            File.Copy(Path.Combine(c.Dir, "bg.bmp"), Path.Combine(c.Dir, "my pic.bmp"))
             c.Start(Program, args)
             ' Without a readable image the question and the chooser would come first.
             Assert.Equal(title, c.WaitFor("^Logon XP"))
