@@ -12,7 +12,7 @@ Public Class installPreview25
         ' The same components that innoScript writes in [components]: the theme always, the
         ' others only when their files are chosen.
         componentList.Items.Add("Theme", True)
-        If (main.txtLogonXP.Text <> "" And main.comboOS.SelectedIndex = 0) Or (main.txtLogonSeven.Text <> "" And main.comboOS.SelectedIndex = 2 And System.IO.File.Exists(App_Path() & "Logon\" & "LogonApplicationSeven.exe")) Or (main.txtLogonSeven.Text <> "" And main.comboOS.SelectedIndex = 1 And System.IO.File.Exists(App_Path() & "Logon\" & "LogonApplicationVista.exe")) Or (main.txtLogonSeven.Text <> "" And main.comboOS.SelectedIndex = 0 And System.IO.File.Exists(App_Path() & "Logon\" & "LogonApplicationXP.exe") And System.IO.File.Exists(App_Path() & "Logon\" & "BmpResEditor.exe")) Then
+        If (main.txtLogonSeven.Text <> "" And main.comboOS.SelectedIndex = 2 And System.IO.File.Exists(App_Path() & "Logon\" & "LogonApplicationSeven.exe")) Or (main.txtLogonSeven.Text <> "" And main.comboOS.SelectedIndex = 1 And System.IO.File.Exists(App_Path() & "Logon\" & "LogonApplicationVista.exe")) Or (main.txtLogonSeven.Text <> "" And main.comboOS.SelectedIndex = 0 And System.IO.File.Exists(App_Path() & "Logon\" & "LogonApplicationXP.exe") And System.IO.File.Exists(App_Path() & "Logon\" & "BmpResEditor.exe")) Then
             componentList.Items.Add("Logon", True)
         End If
         If (main.txtCMF1.Text <> "") Or (main.txtCMF2.Text <> "") Or (main.txtCMF3.Text <> "") Or (main.txtCMF4.Text <> "") Or (main.txtCMF5.Text <> "") Then

@@ -43,9 +43,9 @@ Partial Public Class main
         End Try
 
         Try
-            ' VB's And evaluates every operand. Branding is copied only for OS index 2 and is
-            ' saved under brandName instead of the source file name.
-            If Not (txtBrand.Text = "") And comboOS.SelectedIndex = 2 Then
+            ' VB's And evaluates every operand. Branding is copied for Windows 7 and later (OS
+            ' index 2 and up) and is saved under brandName instead of the source file name.
+            If Not (txtBrand.Text = "") And comboOS.SelectedIndex >= 2 Then
                 My.Computer.FileSystem.CopyFile(Brand.FileName, savePath & "\" & themeboxname.Text & "\" & brandName, True)
             End If
         Catch ex As Exception

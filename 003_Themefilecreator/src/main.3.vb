@@ -125,8 +125,8 @@ Partial Public Class main
         ' exist in %Temp% under the theme name at that point.
         innobox.Text = innobox.Text & "Source:" & Environment.GetEnvironmentVariable("Temp") & "\" & themeboxname.Text & ".theme; DestDir: {win}\Resources\Themes\;" & directoryOptions & vbCrLf
 
-        ' The brand file is packaged only for Windows 7 (index 2).
-        If txtBrand.Text <> "" And comboOS.SelectedIndex = 2 Then innobox.Text = innobox.Text & "Source:" & Brand.FileName & "; DestDir:{win}\Resources\Themes\" & themeboxname.Text & "\;" & directoryOptions & vbCrLf
+        ' The brand file is packaged for Windows 7 and later (index 2 and up).
+        If txtBrand.Text <> "" And comboOS.SelectedIndex >= 2 Then innobox.Text = innobox.Text & "Source:" & Brand.FileName & "; DestDir:{win}\Resources\Themes\" & themeboxname.Text & "\;" & directoryOptions & vbCrLf
 
         If msstylesBox.Text <> "" Then
             innobox.Text = innobox.Text & "Source:" + msstyle.FileName & "; DestDir: {win}\Resources\Themes\" & themeboxname.Text & ";" & directoryOptions & vbCrLf
@@ -273,7 +273,7 @@ Partial Public Class main
             ' The theme component is always listed because the .theme file always uses it.
             innobox.Text = innobox.Text & "Name: theme; Description: Theme; Languages: ;" & " Flags: checkablealone; Types: custom full" & vbCrLf
 
-            If (txtLogonXP.Text <> "" And comboOS.SelectedIndex = 0) Or (txtLogonSeven.Text <> "" And comboOS.SelectedIndex = 2 And File.Exists(App_Path() & "Logon\" & "LogonApplicationSeven.exe")) Or (txtLogonSeven.Text <> "" And comboOS.SelectedIndex = 1 And File.Exists(App_Path() & "Logon\" & "LogonApplicationVista.exe")) Or (txtLogonSeven.Text <> "" And comboOS.SelectedIndex = 0 And File.Exists(App_Path() & "Logon\" & "LogonApplicationXP.exe") And File.Exists(App_Path() & "Logon\" & "BmpResEditor.exe")) Then
+            If (txtLogonSeven.Text <> "" And comboOS.SelectedIndex = 2 And File.Exists(App_Path() & "Logon\" & "LogonApplicationSeven.exe")) Or (txtLogonSeven.Text <> "" And comboOS.SelectedIndex = 1 And File.Exists(App_Path() & "Logon\" & "LogonApplicationVista.exe")) Or (txtLogonSeven.Text <> "" And comboOS.SelectedIndex = 0 And File.Exists(App_Path() & "Logon\" & "LogonApplicationXP.exe") And File.Exists(App_Path() & "Logon\" & "BmpResEditor.exe")) Then
                 innobox.Text = innobox.Text & "Name: logon; Description: Logon; Flags: checkablealone; Types: custom full" & vbCrLf
             End If
 

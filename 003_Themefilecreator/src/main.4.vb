@@ -657,7 +657,7 @@ Partial Public Class main
                 ' Only the 8/8.1 header carries ThemeId, taken from getGUID() each time the text
                 ' is built.
                 themebox1.Text = "; Copyright © Microsoft Corp." & vbCrLf & "; Made with dot theme creator " & My.Application.Info.Version.Major & "." & My.Application.Info.Version.Minor & " http://www.dottheme.example [Windows 8 and 8.1 theme]" & vbCrLf & "[Theme]" & vbCrLf & "; Windows 8 & 8.1 - IDS_THEME_DISPLAYNAME_AERO" & vbCrLf & "DisplayName=" & themeboxname.Text & vbCrLf & "ThemeId=" & getGUID() & vbCrLf
-                If txtBrand.Text <> "" And comboOS.SelectedIndex = 2 Then
+                If txtBrand.Text <> "" Then
                     themebox1.Text = themebox1.Text & "BrandImage=%SystemRoot%" & "\resources\themes\" & themeboxname.Text & "\" & brandName & vbCrLf
                 End If
                 ' Same layout as the Vista/7 case: [Theme] ends here, and the Computer icon

@@ -811,7 +811,7 @@ Partial Public Class main
     ''' Re-encodes the chosen image as a JPEG in Temp, lowering quality one step per pass until the
     ''' file is under 250000 bytes. Quality starts at 70 and the run aborts once it would drop below
     ''' 25, so at most 46 encodings happen (70 down to 25). Every exit path restores the buttons and
-    ''' the progress bar it disabled here.
+    ''' the progress bar it disabled here, and releases the picked file.
     ''' </summary>
     Public Sub SaveJPGWithCompressionSetting(ByVal path As String)
         Dim Fail_Count As Integer
@@ -822,118 +822,95 @@ Partial Public Class main
         Dim flag As Boolean = False
         Fail_Count_File = 0
 
-        Dim img As New Bitmap(path)
+        Using img As New Bitmap(path)
 
-        ProgressBar1.Value = 0
-        ProgressBar1.Visible = True
+            ProgressBar1.Value = 0
+            ProgressBar1.Visible = True
 
-        txtLogonSeven.Text = ""
-        logonSevenPath = ""
-        btnLogonSeven.Enabled = False
-        themebuttonreload.Enabled = False
+            txtLogonSeven.Text = ""
+            logonSevenPath = ""
+            btnLogonSeven.Enabled = False
+            themebuttonreload.Enabled = False
 
-        XLogonSeven.Enabled = False
+            XLogonSeven.Enabled = False
 
-        LinkLabel8.Visible = False
+            LinkLabel8.Visible = False
 
-        ' Application.DoEvents keeps the form repainting during the loop. The disabled buttons
-        ' stop the user from starting a second run or clearing the path mid-run.
-        While flag = False
-            Application.DoEvents()
+            ' Application.DoEvents keeps the form repainting during the loop. The disabled buttons
+            ' stop the user from starting a second run or clearing the path mid-run.
+            While flag = False
+                Application.DoEvents()
 
-            ' The bar wraps back to 0 instead of tracking real progress, because the number of
-            ' passes is not known in advance.
-            If (ProgressBar1.Value + 3) < 100 Then
-                ProgressBar1.Value = ProgressBar1.Value + 3
-            Else
-                ProgressBar1.Value = 0
-            End If
+                ' The bar wraps back to 0 instead of tracking real progress, because the number of
+                ' passes is not known in advance.
+                If (ProgressBar1.Value + 3) < 100 Then
+                    ProgressBar1.Value = ProgressBar1.Value + 3
+                Else
+                    ProgressBar1.Value = 0
+                End If
 
-            ' Delete the previous pass's output first, so the size check below reads only this
-            ' pass's file. Exit While leaves as soon as a delete succeeds. Fail_Count_File is
-            ' never reset between passes, so the sixth failed delete over the whole run aborts.
-            While File.Exists(Environment.GetEnvironmentVariable("Temp") + "\backgroundDefault.jpg")
-                Try
-                    My.Computer.FileSystem.DeleteFile(Environment.GetEnvironmentVariable("Temp") + "\backgroundDefault.jpg")
-                    Exit While
-                Catch
-                    If Fail_Count_File = 5 Then
-                        MsgBox("Error, limpie temporales e intente nuevamente.", MsgBoxStyle.Exclamation, "Error")
-                        txtLogonSeven.Text = ""
-                        logonSevenPath = ""
-                        ProgressBar1.Visible = False
-                        btnLogonSeven.Enabled = True
-                        themebuttonreload.Enabled = True
-                        XLogonSeven.Enabled = True
+                ' Delete the previous pass's output first, so the size check below reads only this
+                ' pass's file. Exit While leaves as soon as a delete succeeds. Fail_Count_File is
+                ' never reset between passes, so the sixth failed delete over the whole run aborts.
+                While File.Exists(Environment.GetEnvironmentVariable("Temp") + "\backgroundDefault.jpg")
+                    Try
+                        My.Computer.FileSystem.DeleteFile(Environment.GetEnvironmentVariable("Temp") + "\backgroundDefault.jpg")
+                        Exit While
+                    Catch
+                        If Fail_Count_File = 5 Then
+                            MsgBox("Error, limpie temporales e intente nuevamente.", MsgBoxStyle.Exclamation, "Error")
+                            txtLogonSeven.Text = ""
+                            logonSevenPath = ""
+                            ProgressBar1.Visible = False
+                            btnLogonSeven.Enabled = True
+                            themebuttonreload.Enabled = True
+                            XLogonSeven.Enabled = True
 
-                        LinkLabel8.Visible = False
-                        Exit Sub
-                    Else
-                        Fail_Count_File = Fail_Count_File + 1
-                    End If
-                End Try
-            End While
+                            LinkLabel8.Visible = False
+                            Exit Sub
+                        Else
+                            Fail_Count_File = Fail_Count_File + 1
+                        End If
+                    End Try
+                End While
 
-            ' Reset on every pass, so each encoding attempt gets its own five retries, unlike the
-            ' delete counter above.
-            Fail_Count = 0
-            Dim myEncoderParameters As EncoderParameters
-            Dim myImageCodecInfo As Imaging.ImageCodecInfo
+                ' Reset on every pass, so each encoding attempt gets its own five retries, unlike the
+                ' delete counter above.
+                Fail_Count = 0
+                Dim myEncoderParameters As EncoderParameters
+                Dim myImageCodecInfo As Imaging.ImageCodecInfo
 
-            Do
-                myEncoderParameters = New EncoderParameters(1)
-                myEncoderParameters.Param(0) = _
-                    New EncoderParameter(Encoder.Quality, myCount)
-                myImageCodecInfo = GetEncoderInfo("image/jpeg")
+                Do
+                    myEncoderParameters = New EncoderParameters(1)
+                    myEncoderParameters.Param(0) = _
+                        New EncoderParameter(Encoder.Quality, myCount)
+                    myImageCodecInfo = GetEncoderInfo("image/jpeg")
 
-                Try
-                    img.Save(filePath, myImageCodecInfo, myEncoderParameters)
-                    Exit Do
-                Catch ex As Exception
-                    If Fail_Count = 5 Then
-                        MsgBox("Error al procesar, intente nuevamente", MsgBoxStyle.Information, "Error")
-                        txtLogonSeven.Text = ""
-                        logonSevenPath = ""
-                        ProgressBar1.Visible = False
-                        btnLogonSeven.Enabled = True
-                        themebuttonreload.Enabled = True
-                        XLogonSeven.Enabled = True
+                    Try
+                        img.Save(filePath, myImageCodecInfo, myEncoderParameters)
+                        Exit Do
+                    Catch ex As Exception
+                        If Fail_Count = 5 Then
+                            MsgBox("Error al procesar, intente nuevamente", MsgBoxStyle.Information, "Error")
+                            txtLogonSeven.Text = ""
+                            logonSevenPath = ""
+                            ProgressBar1.Visible = False
+                            btnLogonSeven.Enabled = True
+                            themebuttonreload.Enabled = True
+                            XLogonSeven.Enabled = True
 
-                        LinkLabel8.Visible = False
-                        Exit Sub
-                    Else
-                        Fail_Count = Fail_Count + 1
-                    End If
-                End Try
-            Loop
+                            LinkLabel8.Visible = False
+                            Exit Sub
+                        Else
+                            Fail_Count = Fail_Count + 1
+                        End If
+                    End Try
+                Loop
 
-            ' Save can finish without raising an error and still leave no file. Without this
-            ' check, FileInfo.Length below would throw.
-            If Not File.Exists(Environment.GetEnvironmentVariable("Temp") + "\backgroundDefault.jpg") Then
-                MsgBox("Error al procesar, intente nuevamente", MsgBoxStyle.Information, "Error")
-                txtLogonSeven.Text = ""
-                logonSevenPath = ""
-                ProgressBar1.Visible = False
-                btnLogonSeven.Enabled = True
-                themebuttonreload.Enabled = True
-                XLogonSeven.Enabled = True
-
-                LinkLabel8.Visible = False
-                Exit Sub
-            End If
-
-            ' A new FileInfo on each pass, so Length reflects the file just written.
-            Dim imagen As FileInfo = New FileInfo(Environment.GetEnvironmentVariable("Temp") + "\backgroundDefault.jpg")
-
-            ' The 250000-byte limit must match the one in btnLogonSeven_Click. Otherwise an image
-            ' could pass one check and fail the other.
-            If imagen.Length >= 250000 Then
-                myCount = myCount - 1
-
-                ' Example: if the pass at quality 25 is still too big, myCount becomes 24 and the
-                ' run stops here instead of encoding again.
-                If myCount < 25 Then
-                    MsgBox("Error al procesar imagen, elija otro archivo, esto se debe a demasiada perdida de calidad.", MsgBoxStyle.Critical, Nothing)
+                ' Save can finish without raising an error and still leave no file. Without this
+                ' check, FileInfo.Length below would throw.
+                If Not File.Exists(Environment.GetEnvironmentVariable("Temp") + "\backgroundDefault.jpg") Then
+                    MsgBox("Error al procesar, intente nuevamente", MsgBoxStyle.Information, "Error")
                     txtLogonSeven.Text = ""
                     logonSevenPath = ""
                     ProgressBar1.Visible = False
@@ -944,19 +921,43 @@ Partial Public Class main
                     LinkLabel8.Visible = False
                     Exit Sub
                 End If
-            Else
-                ' On success the logon image points at the Temp copy, not the user's file. A later
-                ' compression run deletes and overwrites that same file.
-                txtLogonSeven.Text = "Almacenado en temporal"
-                logonSevenPath = Environment.GetEnvironmentVariable("Temp") + "\backgroundDefault.jpg"
-                flag = True
-                ProgressBar1.Visible = False
-                btnLogonSeven.Enabled = True
-                themebuttonreload.Enabled = True
-                XLogonSeven.Enabled = True
-                LinkLabel8.Visible = True
-            End If
-        End While
+
+                ' A new FileInfo on each pass, so Length reflects the file just written.
+                Dim imagen As FileInfo = New FileInfo(Environment.GetEnvironmentVariable("Temp") + "\backgroundDefault.jpg")
+
+                ' The 250000-byte limit must match the one in btnLogonSeven_Click. Otherwise an image
+                ' could pass one check and fail the other.
+                If imagen.Length >= 250000 Then
+                    myCount = myCount - 1
+
+                    ' Example: if the pass at quality 25 is still too big, myCount becomes 24 and the
+                    ' run stops here instead of encoding again.
+                    If myCount < 25 Then
+                        MsgBox("Error al procesar imagen, elija otro archivo, esto se debe a demasiada perdida de calidad.", MsgBoxStyle.Critical, Nothing)
+                        txtLogonSeven.Text = ""
+                        logonSevenPath = ""
+                        ProgressBar1.Visible = False
+                        btnLogonSeven.Enabled = True
+                        themebuttonreload.Enabled = True
+                        XLogonSeven.Enabled = True
+
+                        LinkLabel8.Visible = False
+                        Exit Sub
+                    End If
+                Else
+                    ' On success the logon image points at the Temp copy, not the user's file. A later
+                    ' compression run deletes and overwrites that same file.
+                    txtLogonSeven.Text = "Almacenado en temporal"
+                    logonSevenPath = Environment.GetEnvironmentVariable("Temp") + "\backgroundDefault.jpg"
+                    flag = True
+                    ProgressBar1.Visible = False
+                    btnLogonSeven.Enabled = True
+                    themebuttonreload.Enabled = True
+                    XLogonSeven.Enabled = True
+                    LinkLabel8.Visible = True
+                End If
+            End While
+        End Using
     End Sub
 
     ''' <summary>
