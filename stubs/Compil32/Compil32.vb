@@ -1,6 +1,7 @@
 ' Stand-in for the Inno Setup compiler Compil32.exe: for "/cc <script>" it reads OutputDir and
 ' OutputBaseFilename from the script's [Setup] section and writes <OutputDir>\<OutputBaseFilename>.exe
-' holding the script; it exits with 1 when the script is missing. The caller joins the script's
+' holding the script (an empty OutputDir means the folder Output beside the script, as in Inno
+' Setup); it exits with 1 when the script is missing. The caller joins the script's
 ' path with a backslash, which reaches this program intact inside the quotes (MONO_IOMAP=all
 ' resolves it).
 Module Compil32
@@ -19,6 +20,7 @@ Module Compil32
                 If name = "outputbasefilename" Then outputBase = line.Substring(line.IndexOf("=") + 1).Trim()
             End If
         Next
+        If outputDir = "" Then outputDir = Path.Combine(Path.GetDirectoryName(args(1).Replace("\"c, Path.DirectorySeparatorChar)), "Output")
         Directory.CreateDirectory(outputDir)
         File.Copy(args(1), Path.Combine(outputDir, outputBase & ".exe"), True)
         Return 0
