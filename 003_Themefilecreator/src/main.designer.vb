@@ -1170,8 +1170,8 @@ Partial Public Class main
         '
         Me.icoBox1.Location = New System.Drawing.Point(27, 14)
         Me.icoBox1.Name = "icoBox1"
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
+        InitializeAdditionalAndCursors()
+        InitializeSoundsAndOthers()
+        InitializeOutputAndScript()
     End Sub
 End Class

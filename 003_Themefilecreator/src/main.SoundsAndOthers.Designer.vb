@@ -5,7 +5,7 @@ Partial Class main
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart3()
+    Private Sub InitializeSoundsAndOthers()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(main))
         Me.SoundPanel.Controls.Add(Me.SX13)
         Me.SoundPanel.Controls.Add(Me.Label32)

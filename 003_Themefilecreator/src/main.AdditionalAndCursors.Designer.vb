@@ -5,7 +5,7 @@ Partial Class main
     'Se puede modificar usando el Diseñador de Windows Forms.  
     'No lo modifique con el editor de código.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart2()
+    Private Sub InitializeAdditionalAndCursors()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(main))
         Me.icoBox1.ReadOnly = True
         Me.icoBox1.Size = New System.Drawing.Size(10, 20)
