@@ -8,10 +8,10 @@ Partial Public Class main
     ''' in the "no" case.
     ''' </summary>
     Private Function innoScript()
-        Dim chkCreateLogon As Boolean
+        Dim allOk As Boolean
         ' This flag becomes False only in the XP branch with no Shell folder, and it alone decides
         ' the return value.
-        chkCreateLogon = True
+        allOk = True
         ' Every later step appends to innobox.Text, so it must be emptied first or a second call
         ' would add a second script after the first.
         innobox.Text = ""
@@ -157,7 +157,7 @@ Partial Public Class main
                     ' function return "no".
                     Case 0
                         MsgBox("No existe la carpeta Shell adjunto con su estilo, arregle esto antes de continuar.", MsgBoxStyle.Information)
-                        chkCreateLogon = False
+                        allOk = False
                     Case 1
                         innobox.Text = innobox.Text & "Source:" & App_Path() & "VistaFiles\shell\*; DestDir: {win}\Resources\Themes\" & themeboxname.Text & "\Shell; Flags: ignoreversion recursesubdirs createallsubdirs;" & directoryOptions & vbCrLf
                     Case 2
@@ -315,7 +315,7 @@ Partial Public Class main
         End If
         ' The result reflects only the Shell folder check above. Missing logon tools silently drop
         ' their entries instead of failing.
-        If chkCreateLogon = True Then
+        If allOk = True Then
             Return "ok"
         Else
             Return "no"
