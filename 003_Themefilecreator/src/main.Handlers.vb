@@ -817,7 +817,7 @@ Partial Public Class main
         Dim Fail_Count As Integer
         Dim Fail_Count_File As Integer
         ' Kept as Long so the JPEG quality goes into the EncoderParameter as a Long value.
-        Dim myCount As Long = 70
+        Dim quality As Long = 70
         Dim filePath As String = IO.Path.Combine(Environment.GetEnvironmentVariable("Temp"), "backgroundDefault.jpg")
         Dim flag As Boolean = False
         Fail_Count_File = 0
@@ -883,7 +883,7 @@ Partial Public Class main
                 Do
                     myEncoderParameters = New EncoderParameters(1)
                     myEncoderParameters.Param(0) = _
-                        New EncoderParameter(Encoder.Quality, myCount)
+                        New EncoderParameter(Encoder.Quality, quality)
                     myImageCodecInfo = GetEncoderInfo("image/jpeg")
 
                     Try
@@ -928,11 +928,11 @@ Partial Public Class main
                 ' The 250000-byte limit must match the one in btnLogonSeven_Click. Otherwise an image
                 ' could pass one check and fail the other.
                 If imagen.Length >= 250000 Then
-                    myCount = myCount - 1
+                    quality = quality - 1
 
-                    ' Example: if the pass at quality 25 is still too big, myCount becomes 24 and the
+                    ' Example: if the pass at quality 25 is still too big, quality becomes 24 and the
                     ' run stops here instead of encoding again.
-                    If myCount < 25 Then
+                    If quality < 25 Then
                         MsgBox("Error al procesar imagen, elija otro archivo, esto se debe a demasiada perdida de calidad.", MsgBoxStyle.Critical, Nothing)
                         txtLogonSeven.Text = ""
                         logonSevenPath = ""
