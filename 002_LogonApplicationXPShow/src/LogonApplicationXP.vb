@@ -132,8 +132,8 @@ Public Class LogonApplicationXP
 
         ' Half the primary screen, plus 20 pixels of height. For example, a 1920x1080 screen gives
         ' a 960x560 form, so the panel sits at (20, 340) and the about button at (865, 494).
-        Me.Width = CInt(Screen.PrimaryScreen.Bounds.Width / 2)
-        Me.Height = CInt(Screen.PrimaryScreen.Bounds.Height / 2 + 20)
+        Me.Width = Screen.PrimaryScreen.Bounds.Width / 2
+        Me.Height = Screen.PrimaryScreen.Bounds.Height / 2 + 20
         ' Matches the taller-screen position used for panel 1 in showSelectedLogon.
         Logoncredential.Location = New Point(20, Me.Height - 220)
         about.Location = New Point(Me.Width - 95, Me.Height - 66)
@@ -217,12 +217,12 @@ Public Class LogonApplicationXP
                     Logoncredential.Image = My.Resources.Logon1.Logon21
                     ' Offsets from the form centre. On a 960x560 form this gives (335, 170) for a
                     ' 280 pixel wide panel.
-                    Logoncredential.Location = New Point(CInt(Me.Width / 2 - 145), CInt(Me.Height / 2 - 110))
+                    Logoncredential.Location = New Point(Me.Width / 2 - 145, Me.Height / 2 - 110)
                     Logoncredential.SizeMode = PictureBoxSizeMode.StretchImage
                     Logoncredential.Size = New Point(280, 215)
                 Else
                     Logoncredential.Image = My.Resources.Logon1.Logon21
-                    Logoncredential.Location = New Point(CInt(Me.Width / 2 - 160), CInt(Me.Height / 2 - 110))
+                    Logoncredential.Location = New Point(Me.Width / 2 - 160, Me.Height / 2 - 110)
                 End If
             Case 3
                 If Screen.PrimaryScreen.Bounds.Height <= 768 Then
@@ -237,32 +237,32 @@ Public Class LogonApplicationXP
             Case 4
                 If Screen.PrimaryScreen.Bounds.Height <= 768 Then
                     Logoncredential.Image = My.Resources.Logon1.Logon41
-                    Logoncredential.Location = New Point(Me.Width - 230, CInt(Me.Height / 2 - 110))
+                    Logoncredential.Location = New Point(Me.Width - 230, Me.Height / 2 - 110)
                     Logoncredential.SizeMode = PictureBoxSizeMode.StretchImage
                     Logoncredential.Size = New Point(220, 164)
                 Else
                     Logoncredential.Image = My.Resources.Logon1.Logon41
-                    Logoncredential.Location = New Point(Me.Width - 350, CInt(Me.Height / 2 - 110))
+                    Logoncredential.Location = New Point(Me.Width - 350, Me.Height / 2 - 110)
                 End If
             Case 5
                 If Screen.PrimaryScreen.Bounds.Height <= 768 Then
                     Logoncredential.Image = My.Resources.Logon1.Logon51
-                    Logoncredential.Location = New Point(CInt(Me.Width / 2 - 120), CInt(Me.Height / 2 - 110))
+                    Logoncredential.Location = New Point(Me.Width / 2 - 120, Me.Height / 2 - 110)
                     Logoncredential.SizeMode = PictureBoxSizeMode.StretchImage
                     Logoncredential.Size = New Point(250, 208)
                 Else
                     Logoncredential.Image = My.Resources.Logon1.Logon51
-                    Logoncredential.Location = New Point(CInt(Me.Width / 2 - 160), CInt(Me.Height / 2 - 110))
+                    Logoncredential.Location = New Point(Me.Width / 2 - 160, Me.Height / 2 - 110)
                 End If
             Case 6
                 If Screen.PrimaryScreen.Bounds.Height <= 768 Then
                     Logoncredential.Image = My.Resources.Logon1.Logon61
-                    Logoncredential.Location = New Point(CInt(Me.Width / 2 - 100), CInt(Me.Height / 2 - 110))
+                    Logoncredential.Location = New Point(Me.Width / 2 - 100, Me.Height / 2 - 110)
                     Logoncredential.SizeMode = PictureBoxSizeMode.StretchImage
                     Logoncredential.Size = New Point(200, 175)
                 Else
                     Logoncredential.Image = My.Resources.Logon1.Logon61
-                    Logoncredential.Location = New Point(CInt(Me.Width / 2 - 160), CInt(Me.Height / 2 - 110))
+                    Logoncredential.Location = New Point(Me.Width / 2 - 160, Me.Height / 2 - 110)
                 End If
         End Select
     End Sub
