@@ -317,7 +317,7 @@ SkipMe:
     ''' has closed it.
     ''' </summary>
     Private Sub applySelectedLogon(ByVal idnumber As Integer)
-        Dim im1 As Bitmap = CType(Image.FromFile(logonPath), Bitmap)
+        Dim im1 As Bitmap = Image.FromFile(logonPath)
         Dim respass As String = Environment.GetEnvironmentVariable("windir") & "\resources\logonXP.exe"
         Dim writer As BinaryWriter
         ' Without write access to Temp or the resources folder the apply stops here with a
