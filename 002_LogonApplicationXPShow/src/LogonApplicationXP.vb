@@ -22,14 +22,12 @@ Public Class LogonApplicationXP
 
         Dim splited As String()
         Dim tempCom As Integer
-        Dim commands As String
         Dim bypass As Boolean = False
         ' Arguments are split on single spaces, so a quoted path with spaces arrives in pieces;
         ' the /f handling and the Case Else branch join them back together.
         splited = Split(Microsoft.VisualBasic.Command(), " ", -1)
         For tempCom = LBound(splited) To UBound(splited)
-            commands = LCase(splited(tempCom))
-            Select Case commands
+            Select Case LCase(splited(tempCom))
                 Case "/o"
                     onlyDtc = True
                 Case "/d"
