@@ -1,5 +1,4 @@
 Partial Class main
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents innoSetupFile As System.Windows.Forms.FolderBrowserDialog
     Friend WithEvents createFile As System.Windows.Forms.Button

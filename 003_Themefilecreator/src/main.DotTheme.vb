@@ -1,5 +1,4 @@
 Partial Public Class main
-    Inherits Form
 
 
 #Region "Write .theme"

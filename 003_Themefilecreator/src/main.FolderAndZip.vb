@@ -1,7 +1,6 @@
 Imports System.IO
 
 Partial Public Class main
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Returns "ok" when every tracked category copied, otherwise "no". Callers compare against

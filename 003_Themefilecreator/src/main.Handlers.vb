@@ -3,7 +3,6 @@ Imports System.Drawing.Imaging
 Imports System.Text.RegularExpressions
 
 Partial Public Class main
-    Inherits System.Windows.Forms.Form
 
     Private Sub innoSaveButton_Click(sender As System.Object, e As System.EventArgs) Handles innoSaveButton.Click
         If innoSetupFile.ShowDialog() = Windows.Forms.DialogResult.OK Then

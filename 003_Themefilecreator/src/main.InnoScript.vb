@@ -1,6 +1,5 @@
 Imports System.IO
 Partial Public Class main
-    Inherits Form
 
     ''' <summary>
     ''' Rebuilds the whole Inno Setup script in innobox.Text and returns "ok", or "no" when Windows

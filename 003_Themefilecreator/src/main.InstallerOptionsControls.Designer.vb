@@ -1,5 +1,4 @@
 Partial Class main
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents CMF5 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents chkInstallerOptions As System.Windows.Forms.CheckBox

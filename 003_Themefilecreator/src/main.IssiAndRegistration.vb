@@ -5,9 +5,8 @@ Imports Microsoft.Win32
 
 
 Partial Public Class main
-    Inherits System.Windows.Forms.Form
 
-#Region "NON-CLIENT AREA AND COLORS"
+#Region "CONTEXT MENUS AND SCREENSAVER"
 
     Private Sub btnCMF3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCMF3.Click
         ' The filter limits selection to .cmf files. The box is only updated when the dialog

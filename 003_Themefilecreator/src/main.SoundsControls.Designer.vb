@@ -1,5 +1,4 @@
 Partial Class main
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents cursor10 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents cursor11 As System.Windows.Forms.OpenFileDialog

@@ -1,5 +1,4 @@
 Partial Class main
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents CX3 As System.Windows.Forms.Button
     Friend WithEvents CX2 As System.Windows.Forms.Button

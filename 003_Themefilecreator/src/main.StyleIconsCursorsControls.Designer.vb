@@ -1,5 +1,4 @@
 Partial Class main
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents msstyle As System.Windows.Forms.OpenFileDialog
     Friend WithEvents ico1 As System.Windows.Forms.OpenFileDialog

@@ -11,7 +11,6 @@ Imports Theme_file_creator.myLib.HelperClass
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class main
-    Inherits System.Windows.Forms.Form
 
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
@@ -78,7 +77,7 @@ Partial Public Class main
     Public icoFileName1 As String ' icon filename (My Computer)
     Public icoFileName2 As String ' icon filename (User Folder)
     Public icoFileName3 As String ' icon filename (Network)
-    Public icoFileName4 As String ' icon filename (Documents)
+    Public icoFileName4 As String ' icon filename (Recycle Full)
     Public icoFileName5 As String ' icon filename (Recycle Empty)
     ''' <summary>
     ''' The cursor file name fields follow the same numbering as the cursor controls, 1 to 15, and
