@@ -109,7 +109,6 @@ SkipMe:
         ' Cancelling the dialog or picking an unreadable image ends the program, so the form never
         ' opens without a background.
         If logonPath = "" And onlyDtc = False Then
-            Dim opcion As Boolean = False
             Select Case languageapp
                 Case "sp"
                     logonFile.Title = "Buscar imagen"

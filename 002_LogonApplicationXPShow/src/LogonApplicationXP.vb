@@ -87,7 +87,6 @@ Public Class LogonApplicationXP
             End If
         End Try
         If logonPath = "" And onlyDtc = False Then
-            Dim countB As Boolean = False
             Select Case languageapp
                 ' End stops the process at once when the user declines, cancels or picks an
                 ' unreadable image, so the form is never shown without a background.
